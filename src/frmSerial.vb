@@ -43,7 +43,7 @@ Public Class frmSerial
         strVersion = "Demo"
         Dim frm As New frmSplash
         frmSplash.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub frmSerial_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
