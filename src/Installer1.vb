@@ -31,7 +31,7 @@ Imports System.ComponentModel
     Protected Overrides Sub OnBeforeInstall(ByVal savedState As System.Collections.IDictionary)
         MyBase.OnBeforeInstall(savedState)
         Dim strSource As String = "C:\ObviZo\EFP\serial.dat"
-        If IO.File.Exists(strSource) Then
+        If IO.File.Exists(Replace(strSource, "\", "/")) Then
             IO.File.WriteAllText(strSource, "", System.Text.Encoding.UTF8)
         End If
     End Sub

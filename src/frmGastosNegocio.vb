@@ -420,6 +420,13 @@ Public Class frmGastosNegocio
         End If
     End Sub
     ''' <summary>
+    ''' Under Mono, ShowDialog also disables the dialog itself when it was shown and hidden before,
+    ''' as frmNegocios_Load does, so the dialog enables itself as it appears.
+    ''' </summary>
+    Private Sub frmGastosNegocio_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        Me.Enabled = True
+    End Sub
+    ''' <summary>
     ''' Sets blnValid to False on the first bad grid cell and otherwise leaves it unchanged, so the
     ''' caller must pass True. It checks the current year, then the previous year, then the one
     ''' before, and stops at the first failure. As a result, only one problem is reported per click.
@@ -573,9 +580,10 @@ Public Class frmGastosNegocio
             ' totals get mixed.
             intGastosAnt = SumaGastos(dgGastoAnt, nudGastoAnt1.Value, nudGastoAnt2.Value, nudGastoAnt3.Value, nudGastoAnt4.Value, nudGastoAnt5.Value, nudGastoAnt6.Value)
             intGastosAntAnt = SumaGastos(dgGastoAntAnt, nudGastoAntAnt1.Value, nudGastoAntAnt2.Value, nudGastoAntAnt3.Value, nudGastoAntAnt4.Value, nudGastoAntAnt5.Value, nudGastoAntAnt6.Value)
-            ' Hides rather than closes, so the entered amounts remain if the same instance is
-            ' shown again. Load, and therefore Grid, does not add rows a second time.
-            Me.Hide()
+            ' Closing a form shown with ShowDialog ends the dialog and only hides it, so the
+            ' entered amounts remain if the same instance is shown again. Load, and therefore
+            ' Grid, does not add rows a second time.
+            Me.Close()
         End If
     End Sub
 

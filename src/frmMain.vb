@@ -34,10 +34,10 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Each side button brings its overlapping child form to the front by focusing it.
+    ''' Each side button brings its overlapping child form to the front by activating it.
     ''' </summary>
     Private Sub cmdInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInfo.Click
-        frm.Focus()
+        frm.Activate()
     End Sub
 
     ''' <summary>
@@ -113,19 +113,19 @@ Public Class frmMain
     End Sub
 
     Private Sub cmdCapital_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCapital.Click
-        frm2.Focus()
+        frm2.Activate()
     End Sub
 
     Private Sub cmdDeudas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeudas.Click
-        frm3.Focus()
+        frm3.Activate()
     End Sub
 
     Private Sub cmdNegocios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNegocios.Click
-        frm4.Focus()
+        frm4.Activate()
     End Sub
 
     Private Sub cmdIngresos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIngresos.Click
-        frm5.Focus()
+        frm5.Activate()
     End Sub
 
     Private Sub InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem.Click

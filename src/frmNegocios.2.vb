@@ -5,7 +5,7 @@ Partial Public Class frmNegocios
     ''' Showing and then hiding frmD raises its Load event once, so its grids and boxes exist before
     ''' LimpiarTope touches them. frmD must be assigned before this handler runs.
     ''' </summary>
-    Private Sub frmNegocios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmNegocios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CargaGrid()
         frmD.Show()
         frmD.Hide()

@@ -39,7 +39,7 @@ Partial Public Class frmNegocios
     ''' <summary>
     ''' Leaving for any tab other than the first disables Delete.
     ''' </summary>
-    Private Sub TabCorriente_Leave(sender As Object, e As EventArgs)
+    Private Sub TabCorriente_Leave(sender As Object, e As EventArgs) Handles TabCorriente.Leave
         If tabAños.SelectedIndex <> 0 Then
             cmdDelete.Enabled = False
         End If
@@ -47,7 +47,7 @@ Partial Public Class frmNegocios
     ''' <summary>
     ''' Only the first tab allows grid edits; every other tab makes the grid read-only.
     ''' </summary>
-    Private Sub tabAños_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub tabAños_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabAños.SelectedIndexChanged
         If tabAños.SelectedIndex = 0 Then
             dgActivos.ReadOnly = False
         Else
@@ -59,7 +59,7 @@ Partial Public Class frmNegocios
     ''' Clicking a row in either prior-year list enables Delete and Edit; a negative index leaves
     ''' both as they were.
     ''' </summary>
-    Private Sub lvNegocioAnt_Click(sender As Object, e As EventArgs)
+    Private Sub lvNegocioAnt_Click(sender As Object, e As EventArgs) Handles lvNegocioAnt.Click
         intIndiceLocal = sender.focuseditem.index
 
         If intIndiceLocal >= 0 Then
@@ -68,7 +68,7 @@ Partial Public Class frmNegocios
         End If
     End Sub
 
-    Private Sub lvNegocioAntAnt_Click(sender As Object, e As EventArgs)
+    Private Sub lvNegocioAntAnt_Click(sender As Object, e As EventArgs) Handles lvNegocioAntAnt.Click
         intIndiceLocal = sender.focuseditem.index
 
         If intIndiceLocal >= 0 Then

@@ -235,9 +235,9 @@ Partial Public Class frmNegocios
     Dim blnEdit As Boolean
     ''' <summary>
     ''' Declared with Dim, so the field is Private. Without WithEvents, no Handles clause can name
-    ''' it, and any events of frmGastosNegocio must be wired with AddHandler. It holds Nothing until
-    ''' something assigns it, so any member access before that throws NullReferenceException.
+    ''' it, and any events of frmGastosNegocio must be wired with AddHandler. It is created with
+    ''' this form, so it exists before frmNegocios_Load shows it.
     ''' </summary>
-    Dim frmD As frmGastosNegocio
+    Dim frmD As New frmGastosNegocio
 
 End Class

@@ -5,19 +5,13 @@ Public Class ArranqueTests
     <Fact>
     Public Sub SinSerialLaDemoLlevaALaPortadaYCompilacionAbreLaVentanaPrincipal()
         EnUI(Sub()
-                 Dim frmPortada As frmSplash = Global.EstadosFinancieros.My.MyProject.Forms.frmSplash
-                 Responder("Versión Demo", "OK")
-                 frmPortada.Show()
-                 Assert.Equal(0, Pendientes)
-                 Assert.Equal("Demo|La versión demo de la aplicación limita la utilización de las funcionalidades de la misma. Algunas opciones no apareceran disponibles y se limitará la cantidad de entradas.", lstMensajes(0))
+                 Dim frmPrincipal As frmMain = Principal()
+                 Assert.Equal("Demo|La versión demo de la aplicación limita la utilización de las funcionalidades de la misma. Algunas opciones no apareceran disponibles y se limitará la cantidad de entradas.", lstArranque(0))
                  Assert.Equal("Demo", strVersion)
-                 Assert.True(frmPortada.Visible)
-                 frmPortada.cmdCompilacion.PerformClick()
-                 Dim frmPrincipal As frmMain = Application.OpenForms.OfType(Of frmMain)().Single()
                  Assert.Equal("Estados Financieros Personales - DEMO", frmPrincipal.Text)
                  Assert.Equal("C", strTipoEstado)
                  Assert.IsType(Of frmInfoPersonal)(frmPrincipal.ActiveMdiChild)
-                 Assert.False(frmPortada.Visible)
+                 Assert.False(Global.EstadosFinancieros.My.MyProject.Forms.frmSplash.Visible)
              End Sub)
     End Sub
 
@@ -30,7 +24,6 @@ Public Class ArranqueTests
                  frmLicencia.txtSerial.Text = "20260101-EFP1234567890"
                  Responder("OK")
                  frmLicencia.cmdActivar.PerformClick()
-                 Application.DoEvents()
                  Assert.Equal("Licencia Inválida|El número serial de la licencia no es válido. Favor de intentarlo nuevamente.", lstMensajes(0))
                  Assert.True(frmLicencia.Visible)
                  Assert.Equal("", frmLicencia.txtSerial.Text)

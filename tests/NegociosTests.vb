@@ -1,0 +1,25 @@
+Imports EstadosFinancieros
+
+Public Class NegociosTests
+
+    <Fact>
+    Public Sub SeAñadeUnNegocioConSusActivosSusTresAñosYSuDetalleDeGastos()
+        EnUI(Sub()
+                 Dim frmPrincipal As frmMain = Principal()
+                 Dim frmN As frmNegocios = Hijo(Of frmNegocios)(frmPrincipal)
+                 Assert.Equal(14, frmN.dgActivos.Rows.Count)
+                 Assert.False(frmN.optCorporacion.Enabled)
+                 Llenar(frmPrincipal)
+                 Dim lvi As ListViewItem = frmN.lvNegocios.Items.Cast(Of ListViewItem).Single()
+                 Assert.Equal(78, lvi.SubItems.Count)
+                 ' The detail's total (1000 + 500 + 200) filled the expense box.
+                 Assert.Equal({"Negocio Propio", "Colmado Rivera", "Venta al detal", "Ponce", "300", "2000", "50000", "1700", "20000", "100"}, Enumerable.Range(0, 10).Select(Function(i) lvi.SubItems(i).Text))
+                 Assert.Equal({"1400", "1000", "500", "Seguridad", "200"}, {22, 23, 25, 66, 67}.Select(Function(i) lvi.SubItems(i).Text))
+                 Assert.Equal({"40000", "900", "15000", "900"}, {6, 7, 8, 23}.Select(Function(i) frmN.lvNegocioAnt.Items(0).SubItems(i).Text))
+                 Assert.Equal({"30000", "800", "10000", "800"}, {6, 7, 8, 23}.Select(Function(i) frmN.lvNegocioAntAnt.Items(0).SubItems(i).Text))
+                 Assert.Equal("", frmN.txtNombre.Text)
+                 Assert.Equal(0, frmN.dgActivos(1, 13).Value)
+             End Sub)
+    End Sub
+
+End Class
