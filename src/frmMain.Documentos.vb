@@ -1,6 +1,6 @@
 Imports Microsoft.Office.Interop
-' Not yet done: the engagement letter, the Factura and the business income and expense detail
-' (issue "Engagement letter, Factura and Detalle de Ingresos y Gastos del Negocio") do nothing yet.
+' The documents that frmMain makes in Word: the statement of financial condition, the engagement
+' letter, the Factura and the business income and expense detail.
 Partial Public Class frmMain
 
     ''' <summary>
@@ -269,19 +269,139 @@ Partial Public Class frmMain
             strDocumento &= vbCrLf & objNota.Num & ". " & objNota.Title & vbCrLf & objNota.Info & vbCrLf
         Next
 
+        Documento(strDocumento)
+    End Sub
+
+    ''' <summary>
+    ''' Makes a document in Word with the text given.
+    ''' </summary>
+    Private Sub Documento(ByVal strDocumento As String)
         Dim objWord As New Word.Application
         Dim objDocumento As Word.Document = objWord.Documents.Add()
         objDocumento.Content.InsertAfter(strDocumento)
         objWord.Visible = True
     End Sub
 
+    ''' <summary>
+    ''' The engagement letter, in English, for a compilation ("C") or a review ("R"), with the
+    ''' fee and the extra services item of frm8.
+    ''' </summary>
     Private Sub EngagementLetterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim blnValid As Boolean = True
+        strMensaje = "No se puede crear la carta de compromiso. "
+        ValidacionEngage(blnValid)
+        If Not blnValid Then
+            Exit Sub
+        End If
+        frm8.ShowDialog()
+
+        Dim strInfo() As String = InfoCompañia()
+        Dim genero01 As String = ""
+        English(genero01)
+        Dim strCliente As String = genero01 & " " & Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text)
+        Dim strTrabajo As String = "compile"
+        If strTipoEstado = "R" Then
+            strTrabajo = "review"
+        End If
+        Documento(Fecha(2, "English") & vbCrLf & vbCrLf & strCliente & vbCrLf & Trim(frm.pueblo.Text) & vbCrLf & vbCrLf &
+            "Dear " & strCliente & ":" & vbCrLf & vbCrLf &
+            "This letter confirms our understanding of the terms and objectives of our engagement and the nature and limitations of the services we will provide." & vbCrLf & vbCrLf &
+            "We will provide the following services:" & vbCrLf & vbCrLf &
+            "      1.  We will " & strTrabajo & ", from information you provide, your statement of financial condition as of " & Fecha(1, "English") & " and the related notes." & vbNewLine & vbNewLine &
+            strServicios & vbCrLf &
+            "Our fee for these services will be " & Format(sngFees, "$#,##0.00") & "." & vbCrLf & vbCrLf &
+            "If this letter correctly expresses your understanding, please sign below and return a copy to us." & vbCrLf & vbCrLf &
+            "Sincerely," & vbCrLf & vbCrLf & strInfo(0) & vbCrLf & "License No. " & strInfo(8) & vbCrLf & vbCrLf &
+            "Accepted by:" & vbCrLf & vbCrLf & "______________________________" & vbCrLf & strCliente & vbCrLf & "Date: ________________" & vbCrLf)
     End Sub
 
+    ''' <summary>
+    ''' The invoice for the statement, with the fee of frm9.
+    ''' </summary>
     Private Sub Factura(ByVal strIdioma As String)
+        Dim blnValid As Boolean = True
+        strMensaje = "No se puede crear la factura. "
+        ValidacionEngage(blnValid)
+        If Not blnValid Then
+            Exit Sub
+        End If
+        frm9.ShowDialog()
+
+        Dim strInfo() As String = InfoCompañia()
+        Dim strSaludo As String = Trim(frm.saludo_sel.Text)
+        If strIdioma <> "Spanish" Then
+            English(strSaludo)
+        End If
+        Dim strServicio As String
+        Select Case strTipoEstado
+            Case "R"
+                strServicio = Idioma(strIdioma, "Revisión", "Review")
+            Case "C"
+                strServicio = Idioma(strIdioma, "Compilación", "Compilation")
+            Case Else
+                strServicio = Idioma(strIdioma, "Preparación", "Preparation")
+        End Select
+        strServicio &= Idioma(strIdioma, " del estado de situación financiera personal al ", " of the personal statement of financial condition as of ") & Fecha(1, strIdioma)
+        Documento(strInfo(0) & vbCrLf & strInfo(1) & vbCrLf & strInfo(2) & vbCrLf & strInfo(3) & ", " & strInfo(4) & " " & strInfo(5) & vbCrLf &
+            Idioma(strIdioma, "Tel. ", "Phone ") & strInfo(6) & vbCrLf & vbCrLf &
+            Idioma(strIdioma, "FACTURA", "INVOICE") & vbCrLf & Idioma(strIdioma, "Fecha: ", "Date: ") & Fecha(2, strIdioma) & vbCrLf & vbCrLf &
+            Idioma(strIdioma, "Cliente: ", "Client: ") & strSaludo & " " & Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text) & vbCrLf & Trim(frm.pueblo.Text) & vbCrLf & vbCrLf &
+            Idioma(strIdioma, "Servicio", "Service").PadRight(90) & Idioma(strIdioma, "Cantidad", "Amount").PadLeft(15) & vbCrLf &
+            strServicio.PadRight(90) & Format(sngFees2, "$#,##0.00").PadLeft(15) & vbCrLf & vbCrLf &
+            "Total".PadRight(90) & Format(sngFees2, "$#,##0.00").PadLeft(15) & vbCrLf)
     End Sub
 
+    ''' <summary>
+    ''' The income and expense detail of the businesses checked in frm10, the three years side by
+    ''' side. Nothing is made when no business is checked.
+    ''' </summary>
     Private Sub IGN(ByVal strIdioma As String)
+        frm10.lvIGN.Items.Clear()
+        For Each lvi As ListViewItem In frm4.lvNegocios.Items
+            frm10.lvIGN.Items.Add(lvi.SubItems(1).Text).SubItems.Add(lvi.SubItems(2).Text)
+        Next
+        intIGN = 0
+        frm10.ShowDialog()
+        If intIGN = 0 Then
+            Exit Sub
+        End If
+
+        Dim strIngles() As String = {"Salaries", "Professional services", "Rent", "Insurance premiums", "Telecommunication services", "Internet and television services", "Bundled services", "Advertising", "Royalties",
+            "Virtual tools and subscriptions", "Professional association dues", "Condominium maintenance fees", "Court or out-of-court settlements", "Continuing education", "Interest on business debts",
+            "Property taxes", "Other taxes", "State Insurance Fund policy", "Sales and use tax paid", "Depreciation", "Electricity", "Water and sewer", "Health or accident plans", "Federal Social Security",
+            "Unemployment insurance", "Automobile expenses", "Other motor vehicle expenses", "Repairs and maintenance", "Travel expenses", "Meals and entertainment", "Office supplies",
+            "Supplies used in the business", "Stamps, vouchers and fees", "Shipping and postage", "Uniforms", "Parking and tolls", "Office expenses", "Bank charges", "Bad debts",
+            "Administrative expenses", "Donations", "Other expenses", "Gain or loss on sale of assets"}
+        Dim frmG As New frmGastosNegocio
+        frmG.Grid()
+        Dim lstAños() As ListView = {frm4.lvNegocios, frm4.lvNegocioAnt, frm4.lvNegocioAntAnt}
+        Dim Fila = Function(strEtiqueta As String, dblValores() As Double) strEtiqueta.PadRight(50) & String.Join("", dblValores.Select(Function(d) Cantidad(d).PadLeft(15))) & vbCrLf
+        Dim strDocumento As String = Idioma(strIdioma, "Detalle de Ingresos y Gastos del Negocio", "Business Income and Expense Detail") & vbCrLf &
+            Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text) & vbCrLf
+        For Each intIndice As Integer In intIGNIndex
+            Dim lstItems() As ListViewItem = lstAños.Select(Function(lv) lv.Items(intIndice)).ToArray()
+            Dim Columna = Function(intColumna As Integer) lstItems.Select(Function(lvi) Val(lvi.SubItems(intColumna).Text)).ToArray()
+            With lstItems(0)
+                strDocumento &= vbCrLf & .SubItems(1).Text & vbCrLf & .SubItems(2).Text & vbCrLf & .SubItems(3).Text & vbCrLf & vbCrLf &
+                    "".PadRight(50) & frm4.TabCorriente.Text.PadLeft(15) & frm4.TabAnt.Text.PadLeft(15) & frm4.TabAntAnt.Text.PadLeft(15) & vbCrLf
+            End With
+            strDocumento &= Fila(Idioma(strIdioma, "Ventas netas", "Net sales"), Columna(6)) & Fila(Idioma(strIdioma, "Costo de ventas", "Cost of sales"), Columna(8)) &
+                Fila(Idioma(strIdioma, "Ganancia bruta", "Gross profit"), lstItems.Select(Function(lvi) Val(lvi.SubItems(6).Text) - Val(lvi.SubItems(8).Text)).ToArray()) &
+                Idioma(strIdioma, "Gastos:", "Expenses:") & vbCrLf
+            For intX As Integer = 0 To 42
+                strDocumento &= Fila("  " & Idioma(strIdioma, CStr(frmG.dgGastos.Item(0, intX).Value), strIngles(intX)), Columna(23 + intX))
+            Next
+            ' The six extra expenses that have a name, each year's amount under its name.
+            For intX As Integer = 66 To 76 Step 2
+                Dim intPar As Integer = intX
+                For Each strNombre As String In lstItems.Select(Function(lvi) Trim(lvi.SubItems(intPar).Text)).Where(Function(n) n <> "").Distinct().ToList()
+                    strDocumento &= Fila("  " & strNombre, lstItems.Select(Function(lvi) If(Trim(lvi.SubItems(intPar).Text) = strNombre, Val(lvi.SubItems(intPar + 1).Text), 0)).ToArray())
+                Next
+            Next
+            strDocumento &= Fila(Idioma(strIdioma, "Total de gastos", "Total expenses"), Columna(7)) &
+                Fila(Idioma(strIdioma, "Ingreso neto", "Net income"), lstItems.Select(Function(lvi) Val(lvi.SubItems(6).Text) - Val(lvi.SubItems(8).Text) - Val(lvi.SubItems(7).Text)).ToArray())
+        Next
+        Documento(strDocumento)
     End Sub
 
 End Class

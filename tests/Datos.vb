@@ -3,6 +3,9 @@ Imports EstadosFinancieros
 ''' <summary>Types a client's data on every screen of a main window, through its controls and buttons.</summary>
 Module Datos
 
+    ''' <summary>The accountant's info.txt, as frmCompanyInfo writes it.</summary>
+    Public Const strInfo As String = "Pérez & Asociados" & vbLf & "Calle 1" & vbLf & "Suite 2" & vbLf & "Ponce" & vbLf & "Puerto Rico" & vbLf & "00716" & vbLf & "787-555-0100" & vbLf & "787-555-0101" & vbLf & "CPA-1234" & vbLf & "CPA" & vbLf
+
     Public Sub Llenar(ByVal frmPrincipal As frmMain)
         Dim frmP As frmInfoPersonal = Hijo(Of frmInfoPersonal)(frmPrincipal)
         frmP.saludo_sel.Text = "Sra."

@@ -3,8 +3,6 @@ Imports EstadosFinancieros
 
 Public Class EstadoTests
 
-    Private Const strInfo As String = "Pérez & Asociados" & vbLf & "Calle 1" & vbLf & "Suite 2" & vbLf & "Ponce" & vbLf & "Puerto Rico" & vbLf & "00716" & vbLf & "787-555-0100" & vbLf & "787-555-0101" & vbLf & "CPA-1234" & vbLf & "CPA" & vbLf
-
     ''' <summary>The amount on the statement's line that begins with the label.</summary>
     Private Function Valor(ByVal strDocumento As String, ByVal strEtiqueta As String) As String
         Dim strLinea As String = strDocumento.Split({vbCrLf}, StringSplitOptions.None).First(Function(l) l.StartsWith(strEtiqueta & "  "))
