@@ -11,6 +11,7 @@ Public Class ArchivoTests
                  Dim frmN As frmNegocios = Hijo(Of frmNegocios)(frmPrincipal)
                  Dim lstAntes As List(Of String) = Pantallas(frmPrincipal)
                  Dim strRuta As String = Path.Combine(strCarpeta, "cliente.fsf")
+                 CarpetaDeDatos()
                  Responder(Archivo(strRuta))
                  frmPrincipal.SaveAsToolStripMenuItem.PerformClick()
                  Assert.Equal("IP***", File.ReadAllLines(strRuta)(0))
@@ -33,6 +34,7 @@ Public Class ArchivoTests
                  Dim frmPrincipal As frmMain = Principal()
                  Dim frmP As frmInfoPersonal = Hijo(Of frmInfoPersonal)(frmPrincipal)
                  Dim strRuta As String = Path.Combine(strCarpeta, "otro.fsf")
+                 CarpetaDeDatos()
                  File.WriteAllText(strRuta, "XX***" & vbCrLf)
                  frmP.nombre_txt.Text = "Ana"
                  Responder("No", Archivo(strRuta), "OK")
@@ -70,6 +72,11 @@ Public Class ArchivoTests
                  Assert.Equal("Información Personal|La información no puede ser guardada. Debe escoger el saludo correspondiente.", lstMensajes(1))
                  Assert.True(frmPrincipal.Visible)
              End Sub)
+    End Sub
+
+    ''' <summary>The data folder (Directorio por Defecto) where the file dialogs open, in info.txt.</summary>
+    Private Sub CarpetaDeDatos()
+        File.WriteAllLines("c:/ObviZo/EFP/info.txt", {"", "", "", "", "", "", "", "", "", "CPA", strCarpeta})
     End Sub
 
     ''' <summary>What every screen shows, as text.</summary>

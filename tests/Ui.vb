@@ -56,7 +56,7 @@ Module Ui
                                                                                  exError = ex
                                                                              End Try
                                                                          End Sub))
-        If Not objResultado.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("La interfaz no respondió en 60 segundos: " & String.Join(", ", From f As Form In Application.OpenForms.Cast(Of Form)() Where f.Visible Select f.GetType().Name & " " & f.Text) & "; " & String.Join(", ", lstMensajes) & "; " & colRespuestas.Count)
+        If Not objResultado.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("La interfaz no respondió en 60 segundos: " & String.Join(", ", From f As Form In Application.OpenForms.Cast(Of Form)() Where f.Visible Select f.GetType().Name & " " & f.Text & " " & CStr(If(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f), ""))) & "; " & String.Join(", ", lstMensajes) & "; " & colRespuestas.Count)
         If exError IsNot Nothing Then Throw New Exception(exError.Message, exError)
     End Sub
 
