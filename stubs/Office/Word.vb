@@ -60,13 +60,10 @@ Namespace Microsoft.Office.Interop.Word
     Public Class Range
         Private _Text As String = ""
 
-        Public Property Text() As String
+        Public ReadOnly Property Text() As String
             Get
                 Return _Text
             End Get
-            Set(ByVal value As String)
-                _Text = value
-            End Set
         End Property
 
         Public Sub InsertAfter(ByVal Text As String)
