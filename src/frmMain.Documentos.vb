@@ -372,8 +372,14 @@ Partial Public Class frmMain
             "Unemployment insurance", "Automobile expenses", "Other motor vehicle expenses", "Repairs and maintenance", "Travel expenses", "Meals and entertainment", "Office supplies",
             "Supplies used in the business", "Stamps, vouchers and fees", "Shipping and postage", "Uniforms", "Parking and tolls", "Office expenses", "Bank charges", "Bad debts",
             "Administrative expenses", "Donations", "Other expenses", "Gain or loss on sale of assets"}
-        Dim frmG As New frmGastosNegocio
-        frmG.Grid()
+        ' The Spanish names, as frmGastosNegocio.Grid names its rows.
+        Dim strEspañol(42) As String
+        Using frmG As New frmGastosNegocio
+            frmG.Grid()
+            For intX As Integer = 0 To 42
+                strEspañol(intX) = CStr(frmG.dgGastos.Item(0, intX).Value)
+            Next
+        End Using
         Dim lstAños() As ListView = {frm4.lvNegocios, frm4.lvNegocioAnt, frm4.lvNegocioAntAnt}
         Dim Fila = Function(strEtiqueta As String, dblValores() As Double) strEtiqueta.PadRight(50) & String.Join("", dblValores.Select(Function(d) Cantidad(d).PadLeft(15))) & vbCrLf
         Dim strDocumento As String = Idioma(strIdioma, "Detalle de Ingresos y Gastos del Negocio", "Business Income and Expense Detail") & vbCrLf &
@@ -389,7 +395,7 @@ Partial Public Class frmMain
                 Fila(Idioma(strIdioma, "Ganancia bruta", "Gross profit"), lstItems.Select(Function(lvi) Val(lvi.SubItems(6).Text) - Val(lvi.SubItems(8).Text)).ToArray()) &
                 Idioma(strIdioma, "Gastos:", "Expenses:") & vbCrLf
             For intX As Integer = 0 To 42
-                strDocumento &= Fila("  " & Idioma(strIdioma, CStr(frmG.dgGastos.Item(0, intX).Value), strIngles(intX)), Columna(23 + intX))
+                strDocumento &= Fila("  " & Idioma(strIdioma, strEspañol(intX), strIngles(intX)), Columna(23 + intX))
             Next
             ' The six extra expenses that have a name, each year's amount under its name.
             For intX As Integer = 66 To 76 Step 2

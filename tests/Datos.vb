@@ -48,18 +48,15 @@ Module Datos
         For intFila As Integer = 0 To 13
             frmN.dgActivos(1, intFila).Value = (intFila + 1) * 100
         Next
-        Responder(Function(frmDetalle As Form)
-                      Dim frmG As frmGastosNegocio = TryCast(frmDetalle, frmGastosNegocio)
-                      If frmG Is Nothing Then Return False
-                      frmG.dgGastos(1, 0).Value = "1000"
-                      frmG.dgGastos(1, 2).Value = "500"
-                      frmG.txtGasto1.Text = "Seguridad"
-                      frmG.nudGasto1.Value = 200
-                      frmG.dgGastoAnt(1, 0).Value = "900"
-                      frmG.dgGastoAntAnt(1, 0).Value = "800"
-                      frmG.BeginInvoke(New MethodInvoker(AddressOf frmG.cmdSubmit.PerformClick))
-                      Return True
-                  End Function)
+        Responder(Dialogo(Of frmGastosNegocio)(Sub(frmG)
+                                                   frmG.dgGastos(1, 0).Value = "1000"
+                                                   frmG.dgGastos(1, 2).Value = "500"
+                                                   frmG.txtGasto1.Text = "Seguridad"
+                                                   frmG.nudGasto1.Value = 200
+                                                   frmG.dgGastoAnt(1, 0).Value = "900"
+                                                   frmG.dgGastoAntAnt(1, 0).Value = "800"
+                                                   Pulsar(frmG.cmdSubmit)
+                                               End Sub))
         frmN.cmdDetalleG.PerformClick()
         frmN.cmdAdd.PerformClick()
 

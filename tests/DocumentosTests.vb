@@ -3,15 +3,6 @@ Imports EstadosFinancieros
 
 Public Class DocumentosTests
 
-    ''' <summary>Answers the dialog of type T: fills it and clicks its button.</summary>
-    Private Function Dialogo(Of T As Form)(ByVal accion As Action(Of T)) As Func(Of Form, Boolean)
-        Return Function(frmDialogo As Form)
-                   If Not TypeOf frmDialogo Is T Then Return False
-                   accion(CType(frmDialogo, T))
-                   Return True
-               End Function
-    End Function
-
     ''' <summary>Clicks the menu item and returns the document made, or Nothing.</summary>
     Private Function Hacer(ByVal mnu As ToolStripMenuItem) As String
         File.Delete("Documento1.txt")
@@ -40,7 +31,7 @@ Public Class DocumentosTests
                                                      f.nudFees.Value = 1500
                                                      f.chkIncluir.Checked = True
                                                      f.txtServicios.Text = "We will also prepare your income tax return."
-                                                     f.BeginInvoke(New MethodInvoker(AddressOf f.cmdSubmit.PerformClick))
+                                                     Pulsar(f.cmdSubmit)
                                                  End Sub))
                  Dim strCarta As String = Hacer(frmPrincipal.EngagementLetterToolStripMenuItem)
                  Assert.Contains("Dear Mrs. Ana Rivera:", strCarta)
@@ -68,7 +59,7 @@ Public Class DocumentosTests
                  Dim frmPrincipal As frmMain = Cliente()
                  Dim Honorarios = Dialogo(Of frmFactura)(Sub(f)
                                                              f.nudFees.Value = 750
-                                                             f.BeginInvoke(New MethodInvoker(AddressOf f.cmdSubmit.PerformClick))
+                                                             Pulsar(f.cmdSubmit)
                                                          End Sub)
                  Responder(Honorarios)
                  Dim strFactura As String = Hacer(frmPrincipal.EspañolToolStripMenuItem1)
@@ -88,7 +79,7 @@ Public Class DocumentosTests
     Public Sub ElDetalleDelNegocioEscogidoSeHaceEnEspañolYEnIngles()
         EnUI(Sub()
                  Dim frmPrincipal As frmMain = Cliente()
-                 Dim Enviar = Sub(f As frmIGN) f.BeginInvoke(New MethodInvoker(AddressOf f.cmdSubmit.PerformClick))
+                 Dim Enviar = Sub(f As frmIGN) Pulsar(f.cmdSubmit)
                  Responder(Dialogo(Of frmIGN)(Enviar))
                  Assert.Null(Hacer(frmPrincipal.EspañolToolStripMenuItem))
                  Dim Escoger = Dialogo(Of frmIGN)(Sub(f)

@@ -8,14 +8,11 @@ Public Class MenusTests
         EnUI(Sub()
                  Dim frmPrincipal As frmMain = Principal()
                  File.WriteAllLines("c:/ObviZo/EFP/info.txt", {"", "", "", "", "", "", "", "", "", "CPA", "/datos"})
-                 Responder(Function(frmDialogo As Form)
-                               Dim frmRuta As frmDataPath = TryCast(frmDialogo, frmDataPath)
-                               If frmRuta Is Nothing Then Return False
-                               Assert.Equal("/datos", frmRuta.txtPath.Text)
-                               frmRuta.txtPath.Text = "/otro"
-                               frmRuta.BeginInvoke(New MethodInvoker(AddressOf frmRuta.cmdSave.PerformClick))
-                               Return True
-                           End Function, "OK")
+                 Responder(Dialogo(Of frmDataPath)(Sub(frmRuta)
+                                                      Assert.Equal("/datos", frmRuta.txtPath.Text)
+                                                      frmRuta.txtPath.Text = "/otro"
+                                                      Pulsar(frmRuta.cmdSave)
+                                                  End Sub), "OK")
                  frmPrincipal.DfgToolStripMenuItem.PerformClick()
                  Assert.Equal({"Demo|El Demo no permite cambiar el directorio por defecto ('data path')."}, lstMensajes)
                  Assert.Equal("/datos", File.ReadAllLines("c:/ObviZo/EFP/info.txt")(10))
@@ -28,25 +25,19 @@ Public Class MenusTests
                  Dim frmPrincipal As frmMain = Principal()
                  File.WriteAllLines("c:/ObviZo/EFP/info.txt", {"Pérez & Asociados", "Calle 1", "Suite 2", "Ponce", "Puerto Rico", "00716", "787-555-0100", "787-555-0101", "CPA-1234", "CPA", "/datos"})
                  Dim blnBloqueados As Boolean
-                 Responder(Function(frmDialogo As Form)
-                               Dim frmCia As frmCompanyInfo = TryCast(frmDialogo, frmCompanyInfo)
-                               If frmCia Is Nothing Then Return False
-                               blnBloqueados = Not (frmCia.info_co.Enabled Or frmCia.info_tel.Enabled Or frmCia.info_lic.Enabled)
-                               frmCia.optContador.Checked = True
-                               frmCia.BeginInvoke(New MethodInvoker(AddressOf frmCia.cmdSave.PerformClick))
-                               Return True
-                           End Function)
+                 Responder(Dialogo(Of frmCompanyInfo)(Sub(frmCia)
+                                                         blnBloqueados = Not (frmCia.info_co.Enabled Or frmCia.info_tel.Enabled Or frmCia.info_lic.Enabled)
+                                                         frmCia.optContador.Checked = True
+                                                         Pulsar(frmCia.cmdSave)
+                                                     End Sub))
                  frmPrincipal.InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem.PerformClick()
                  Assert.True(blnBloqueados)
                  Assert.Equal({"Pérez & Asociados", "Calle 1", "Suite 2", "Ponce", "Puerto Rico", "00716", "787-555-0100", "787-555-0101", "CPA-1234", "Contador", "/datos"}, File.ReadAllLines("c:/ObviZo/EFP/info.txt"))
                  Dim strLeido As String = ""
-                 Responder(Function(frmDialogo As Form)
-                               Dim frmCia As frmCompanyInfo = TryCast(frmDialogo, frmCompanyInfo)
-                               If frmCia Is Nothing Then Return False
-                               strLeido = frmCia.info_co.Text & "|" & frmCia.lblNombre.Text
-                               frmCia.Close()
-                               Return True
-                           End Function)
+                 Responder(Dialogo(Of frmCompanyInfo)(Sub(frmCia)
+                                                         strLeido = frmCia.info_co.Text & "|" & frmCia.lblNombre.Text
+                                                         frmCia.Close()
+                                                     End Sub))
                  frmPrincipal.InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem.PerformClick()
                  Assert.Equal("Pérez & Asociados|Nombre del Contador:", strLeido)
              End Sub)

@@ -125,17 +125,11 @@ Public Class PantallasTests
                  Dim frmA As frmActivosCapital = Hijo(Of frmActivosCapital)(frmPrincipal)
                  Dim frmD As frmDeudasLargoPlazo = Hijo(Of frmDeudasLargoPlazo)(frmPrincipal)
                  Dim frmI As frmIngresos = Hijo(Of frmIngresos)(frmPrincipal)
-                 Responder("OK", "OK", Function(frmDetalle As Form)
-                                           Dim frmG As frmGastosNegocio = TryCast(frmDetalle, frmGastosNegocio)
-                                           If frmG Is Nothing Then Return False
-                                           frmG.dgGastoAnt(1, 3).Value = "abc"
-                                           frmG.BeginInvoke(New MethodInvoker(AddressOf frmG.cmdSubmit.PerformClick))
-                                           Return True
-                                       End Function, "OK", Function(frmDetalle As Form)
-                                                               If Not TypeOf frmDetalle Is frmGastosNegocio Then Return False
-                                                               frmDetalle.Close()
-                                                               Return True
-                                                           End Function, "OK", "OK", "OK")
+                 Responder("OK", "OK", Dialogo(Of frmGastosNegocio)(Sub(frmG)
+                                                                     frmG.dgGastoAnt(1, 3).Value = "abc"
+                                                                     Pulsar(frmG.cmdSubmit)
+                                                                 End Sub),
+                           "OK", Dialogo(Of frmGastosNegocio)(Sub(frmG) frmG.Close()), "OK", "OK", "OK")
                  frmN.cmdAdd.PerformClick()
                  frmN.txtNombre.Text = "N" : frmN.txtDescripcion.Text = "D" : frmN.cbPueblo.Text = "Ponce"
                  frmN.txtVentasNetasAnt.Text = "1,500"

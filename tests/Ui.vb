@@ -111,7 +111,7 @@ Module Ui
                                      If frmArriba.GetType().Name = "MessageBoxForm" Then
                                          lstMensajes.Add(frmArriba.Text & "|" & frmArriba.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmArriba))
                                      End If
-                                     ctlUI.BeginInvoke(New MethodInvoker(Sub() CType(btn, Object).PerformClick()))
+                                     Pulsar(CType(btn, IButtonControl))
                                  Else
                                      tmr.Stop()
                                      If objRespuesta.Invoke(frmArriba) Then colRespuestas.Dequeue()
@@ -121,6 +121,20 @@ Module Ui
         tmr.Start()
     End Sub
 
+    ''' <summary>An answer for the dialog of type T: the action fills it and clicks its button.</summary>
+    Public Function Dialogo(Of T As Form)(ByVal accion As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(frmDialogo As Form)
+                   If Not TypeOf frmDialogo Is T Then Return False
+                   accion(CType(frmDialogo, T))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Clicks the button once the timer's tick has returned, so the dialog it opens is answered too.</summary>
+    Public Sub Pulsar(ByVal btn As IButtonControl)
+        ctlUI.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
+    End Sub
+
     ''' <summary>An answer for a file dialog: types the path and accepts.</summary>
     Public Function Archivo(ByVal strRuta As String) As Func(Of Form, Boolean)
         Return Function(frmDialogo As Form)
@@ -128,7 +142,7 @@ Module Ui
                    Dim cbNombre As Control = Buscar(frmDialogo, Function(ctl) TypeOf ctl Is ComboBox AndAlso CType(ctl, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
                    If cbNombre Is Nothing Then Return False
                    cbNombre.Text = strRuta
-                   ctlUI.BeginInvoke(New MethodInvoker(Sub() frmDialogo.AcceptButton.PerformClick()))
+                   Pulsar(frmDialogo.AcceptButton)
                    Return True
                End Function
     End Function
