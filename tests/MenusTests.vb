@@ -79,7 +79,7 @@ Public Class MenusTests
         Dim strPrograma As String = New Uri(strCarpeta & "/").MakeRelativeUri(New Uri(GetType(Installer1).Assembly.Location)).ToString()
         Dim objInfo As New ProcessStartInfo("mono", "/usr/lib/mono/4.5/installutil.exe """ & strPrograma & """") With {.UseShellExecute = False}
         objInfo.EnvironmentVariables("MONO_IOMAP") = "all"
-        Process.Start(objInfo).WaitForExit()
+        Process.Start(objInfo).WaitForExit(60000)
         Assert.Equal("", File.ReadAllText("c:/ObviZo/EFP/serial.dat"))
     End Sub
 

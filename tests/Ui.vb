@@ -28,28 +28,41 @@ Module Ui
                 Directory.CreateDirectory(Path.GetDirectoryName(strDestino))
                 File.Copy(strArchivo, strDestino)
             Next
-            Process.Start("ln", "-s c: """ & Path.Combine(strCarpeta, "C:") & """").WaitForExit()
+            Process.Start("ln", "-s c: """ & Path.Combine(strCarpeta, "C:") & """").WaitForExit(10000)
             Directory.SetCurrentDirectory(strCarpeta)
             Dim objListo As New ManualResetEvent(False)
+            Dim exError As Exception = Nothing
             Dim hilo As New Thread(Sub()
-                                       ctlUI = New Control()
-                                       ctlUI.CreateControl()
-                                       Dim h = ctlUI.Handle
+                                       Try
+                                           Dim ctl As New Control()
+                                           ctl.CreateControl()
+                                           Dim h = ctl.Handle
+                                           ctlUI = ctl
+                                       Catch ex As Exception
+                                           exError = ex
+                                       End Try
                                        objListo.Set()
-                                       Application.Run()
+                                       If ctlUI IsNot Nothing Then Application.Run()
                                    End Sub)
             hilo.SetApartmentState(ApartmentState.STA)
             hilo.IsBackground = True
             hilo.Start()
-            objListo.WaitOne()
+            If Not objListo.WaitOne(60000) Then Throw New TimeoutException("La interfaz no arrancó en 60 segundos")
+            If exError IsNot Nothing Then Throw New Exception(exError.Message, exError)
         End SyncLock
     End Sub
 
-    ''' <summary>Runs the action on the UI thread; its exception is thrown here.</summary>
+    ''' <summary>
+    ''' Runs the action on the UI thread; its exception is thrown here. First, while the UI thread
+    ''' waits, the finalizers of what earlier tests left run: without that, Mono's libgdiplus was seen
+    ''' now and then to corrupt the heap and crash the test host.
+    ''' </summary>
     Public Sub EnUI(ByVal accion As Action)
         Iniciar()
         Dim exError As Exception = Nothing
         Dim objResultado As IAsyncResult = ctlUI.BeginInvoke(New MethodInvoker(Sub()
+                                                                             GC.Collect()
+                                                                             GC.WaitForPendingFinalizers()
                                                                              Try
                                                                                  accion()
                                                                              Catch ex As Exception
