@@ -35,8 +35,7 @@ Public Class frmDataPath
 
     Private Sub cmdDialog_Click(sender As Object, e As EventArgs) Handles cmdDialog.Click
         diaDataPath.ShowNewFolderButton = True
-        diaDataPath.ShowDialog()
-        txtPath.Text = diaDataPath.SelectedPath
+        If diaDataPath.ShowDialog() = DialogResult.OK Then txtPath.Text = diaDataPath.SelectedPath
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click

@@ -48,7 +48,7 @@ Partial Class frmEngage
         Me.Panel1.Controls.Add(Me.GroupBox1)
         Me.Panel1.Location = New System.Drawing.Point(12, 12)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(339, 169)
+        Me.Panel1.Size = New System.Drawing.Size(339, 294)
         Me.Panel1.TabIndex = 0
         '
         'cmdSubmit
@@ -72,7 +72,6 @@ Partial Class frmEngage
         Me.gbServicios.TabIndex = 37
         Me.gbServicios.TabStop = False
         Me.gbServicios.Text = "Servicios Adicionales (Revisión)"
-        Me.gbServicios.Visible = False
         '
         'chkIncluir
         '
@@ -136,7 +135,7 @@ Partial Class frmEngage
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.DarkGray
-        Me.ClientSize = New System.Drawing.Size(361, 194)
+        Me.ClientSize = New System.Drawing.Size(361, 319)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None

@@ -14,7 +14,7 @@ Public Class frmEngage
     End Sub
 
     Private Sub cmdSubmit_Click(sender As Object, e As EventArgs) Handles cmdSubmit.Click
-        sngFees = CSng(nudFees.Value)
+        sngFees = CDec(nudFees.Value)
         If chkIncluir.Checked = True Then
             ' A blank paragraph keeps the dialog open; sngFees has already been stored.
             If Trim(txtServicios.Text) = "" Then

@@ -435,10 +435,10 @@ Public Class frmGastosNegocio
         Dim valor As Integer
 
         For i As Integer = 0 To 42
-            ' Value is an Object, which could be the initial Integer or text the user typed. Only
-            ' text that parses as a 32-bit integer passes. Values such as "12.5", "1,000" or
-            ' letters fail. Negative whole numbers pass.
-            If Integer.TryParse(dgGastos(1, i).Value, valor) = False Then
+            ' FormattedValue is the cell's text, the initial 0, what the user typed, or empty
+            ' for a cleared cell. Only text that parses as a 32-bit integer passes. Values such as
+            ' "12.5", "1,000", letters or an empty cell fail. Negative whole numbers pass.
+            If Integer.TryParse(dgGastos(1, i).FormattedValue, valor) = False Then
                 ' The tab text is added to the category name so the message says which year the
                 ' bad cell belongs to.
                 MsgBox("Debe escribir un número entero en la cantidad del gasto '" & dgGastos(0, i).Value & " " & TabCorrienteGastos.Text & "'.", vbExclamation, "Negocios")
@@ -456,7 +456,7 @@ Public Class frmGastosNegocio
             End If
         Next
         For i As Integer = 0 To 42
-            If Integer.TryParse(dgGastoAnt(1, i).Value, valor) = False Then
+            If Integer.TryParse(dgGastoAnt(1, i).FormattedValue, valor) = False Then
                 MsgBox("Debe escribir un número entero en la cantidad del gasto '" & dgGastoAnt(0, i).Value & " " & TabAntGastos.Text & "'.", vbExclamation, "Negocios")
                 dgGastoAnt(1, i).Value = 0
                 dgGastoAnt.CurrentCell = dgGastoAnt(1, i)
@@ -466,7 +466,7 @@ Public Class frmGastosNegocio
             End If
         Next
         For i As Integer = 0 To 42
-            If Integer.TryParse(dgGastoAntAnt(1, i).Value, valor) = False Then
+            If Integer.TryParse(dgGastoAntAnt(1, i).FormattedValue, valor) = False Then
                 MsgBox("Debe escribir un número entero en la cantidad del gasto '" & dgGastoAntAnt(0, i).Value & " " & TabAntAntGastos.Text & "'.", vbExclamation, "Negocios")
                 dgGastoAntAnt(1, i).Value = 0
                 dgGastoAntAnt.CurrentCell = dgGastoAntAnt(1, i)

@@ -114,9 +114,9 @@ Public Class frmIngresos
 
 
         Dim intNumero As Integer
-        ' Anything Int32.TryParse accepts passes, except the exact text "0". "1500" passes, while
-        ' "1500.50", "abc" and "0" are rejected.
-        If Int32.TryParse(txtIngresos.Text, intNumero) = False Or txtIngresos.Text = "0" Then
+        ' Anything Int32.TryParse accepts passes, except zero. "1500" passes, while "1500.50",
+        ' "abc", "0" and "00" are rejected.
+        If Int32.TryParse(txtIngresos.Text, intNumero) = False Or intNumero = 0 Then
             MsgBox("Debe escribir un número entero en el campo 'Ingresos Mensuales'.", vbExclamation + vbOKOnly, "Ingresos")
             txtIngresos.Text = "0"
             txtIngresos.Focus()

@@ -21,8 +21,8 @@ Public Class frmMain
     ''' </summary>
     Dim strDocument As String
     ''' <summary>
-    ''' This is True while a close is in progress. Validacion sets it to False when a check fails,
-    ''' and FormClosing reads it to decide whether to cancel.
+    ''' This is True while a close, New or Open saves first. Validacion sets it to False when a
+    ''' check fails, and MenuSalvar when its dialog is cancelled; the caller then stops.
     ''' </summary>
     Dim blnDispose As Boolean
 
@@ -52,7 +52,7 @@ Public Class frmMain
 
     ''' <summary>
     ''' blnDispose is set first because Validacion, called through MenuSalvar, clears it when any
-    ''' check fails. A failed validation therefore cancels the close.
+    ''' check fails, as MenuSalvar does when its dialog is cancelled. Either one cancels the close.
     ''' </summary>
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         blnDispose = True
@@ -141,11 +141,14 @@ Public Class frmMain
         Dim intRes As Integer
         If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")
-            ' A Cancel answer (2) aborts the open. A Yes answer (6) saves first.
+            ' A Cancel answer (2) aborts the open. A Yes answer (6) saves first, and a save that
+            ' fails validation or is cancelled aborts it too.
             If intRes = 2 Then
                 Exit Sub
             ElseIf intRes = 6 Then
+                blnDispose = True
                 MenuSalvar()
+                If blnDispose = False Then Exit Sub
             End If
         End If
 
@@ -379,17 +382,23 @@ Public Class frmMain
                                     ' This reads the next record marker, which the loop tests at
                                     ' the top.
                                     strTemp = sr.ReadLine()
-                                    For intX = 0 To 26
+                                    ' Zeros fill the prior-year lists to column 65 and the current
+                                    ' year's from 63 to 65; then six blank and zero pairs fill
+                                    ' columns 66 to 77 of all three, as Salvar reads them.
+                                    For intX = 0 To 41
                                         frm4.lvNegocioAnt.Items(intX2).SubItems.Add("0")
                                         frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add("0")
+                                        If intX > 38 Then frm4.lvNegocios.Items(intX2).SubItems.Add("0")
                                     Next
 
-                                    For intX = 0 To 6
+                                    For intX = 0 To 5
                                         frm4.lvNegocioAnt.Items(intX2).SubItems.Add(" ")
                                         frm4.lvNegocioAnt.Items(intX2).SubItems.Add("0")
 
                                         frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(" ")
                                         frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add("0")
+                                        frm4.lvNegocios.Items(intX2).SubItems.Add(" ")
+                                        frm4.lvNegocios.Items(intX2).SubItems.Add("0")
                                     Next
                                 Else
                                     ' Normal layout: strTemp is the prior-year line, and the line
@@ -468,10 +477,14 @@ Public Class frmMain
                                             frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(strTemp)
                                             strTemp = sr.ReadLine()
                                         Else
-                                            ' A detail line of any other length is discarded. Each
-                                            ' list gets 43 zeros (columns 23 to 65) and then six
-                                            ' blank and zero pairs (columns 66 to 77), which also
-                                            ' gives 55 columns.
+                                            ' A detail block whose first line has any other length
+                                            ' is discarded, up to the next record marker, which the
+                                            ' loop then tests. Each list gets 43 zeros (columns 23
+                                            ' to 65) and then six blank and zero pairs (columns 66
+                                            ' to 77), which also gives 55 columns.
+                                            Do
+                                                strTemp = sr.ReadLine()
+                                            Loop While InStr(strTemp, "&@&") > 0
                                             For intX = 0 To 42
                                                 frm4.lvNegocios.Items(intX3).SubItems.Add("0")
                                                 frm4.lvNegocioAnt.Items(intX3).SubItems.Add("0")
@@ -653,7 +666,7 @@ Public Class frmMain
         End If
         ' Int32.TryParse accepts only whole numbers, with optional surrounding spaces. "1500"
         ' passes, while "1,500", "10.50" and an empty cell fail.
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 0).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 0).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Efectivo'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             ' The failing cell is reset to 0 and opened for editing, so the user retypes the value
@@ -665,7 +678,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 1).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 1).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Certificados de Depósito'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 1).Value = 0
@@ -675,7 +688,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 2).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 2).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Cuentas por Cobrar'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 2).Value = 0
@@ -685,7 +698,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 3).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 3).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Pólizas de Seguro - Cash Values'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 3).Value = 0
@@ -695,7 +708,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 4).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 4).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Muebles y Enseres'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 4).Value = 0
@@ -705,7 +718,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 5).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 5).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Vehículos de Motor'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 5).Value = 0
@@ -715,7 +728,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 6).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 6).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Joyas'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 6).Value = 0
@@ -725,7 +738,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 7).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 7).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Opciones de Acciones'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 7).Value = 0
@@ -735,7 +748,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 8).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 8).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Otros Activos'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 8).Value = 0
@@ -745,7 +758,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 0).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 0).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Gastos Acumulados por Pagar'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 0).Value = 0
@@ -755,7 +768,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 1).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 1).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Contribuciones por Pagar'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 1).Value = 0
@@ -765,7 +778,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 2).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 2).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Tarjetas de Crédito'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 2).Value = 0
@@ -775,7 +788,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 3).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 3).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Pensión Alimentaria'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 3).Value = 0
@@ -785,7 +798,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 4).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 4).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Líneas de Crédito'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 4).Value = 0
@@ -795,7 +808,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 5).Value), intX) = False Then
+        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 5).FormattedValue), intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Otras Deudas'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 5).Value = 0
@@ -1385,6 +1398,7 @@ Public Class frmMain
                         strDocument = .FileName
                     Else
                         MsgBox("La información no ha sido guardada.", MsgBoxStyle.Information, "Cancelado")
+                        blnDispose = False
                     End If
                 End With
             End If
@@ -1403,11 +1417,12 @@ Public Class frmMain
             If intRes = 2 Then
                 Exit Sub
             ElseIf intRes = 6 Then
+                blnDispose = True
                 MenuSalvar()
-
+                If blnDispose = False Then Exit Sub
             End If
             ' Both Yes and No end in a cleared form with no document path. Yes runs MenuSalvar
-            ' first.
+            ' first, and a save that fails or is cancelled keeps the form as it is.
             BorrarApp()
             strDocument = ""
             frm.Activate()

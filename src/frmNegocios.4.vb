@@ -185,7 +185,7 @@ Partial Public Class frmNegocios
 
 
         'Efectivo
-        If Not Integer.TryParse(dgActivos(1, 0).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 0).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Efectivo'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 0).Value = 0
             ' Column 1 holds the amounts and rows 0 to 13 are read by fixed position, so the grid
@@ -201,7 +201,7 @@ Partial Public Class frmNegocios
         End If
 
         'Certificados de Depósito a Corto Plazo
-        If Not Integer.TryParse(dgActivos(1, 1).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 1).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Certificados de Depósito'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 1).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 1)
@@ -211,7 +211,7 @@ Partial Public Class frmNegocios
         End If
 
         'Cuentas por Cobrar
-        If Not Integer.TryParse(dgActivos(1, 2).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 2).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Cuentas por Cobrar'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 2).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 2)
@@ -221,7 +221,7 @@ Partial Public Class frmNegocios
         End If
 
         'Instrumentos Negociables
-        If Not Integer.TryParse(dgActivos(1, 3).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 3).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Instrumentos Negociables'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 3).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 3)
@@ -231,7 +231,7 @@ Partial Public Class frmNegocios
         End If
 
         'Polizas de seguro
-        If Not Integer.TryParse(dgActivos(1, 4).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 4).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Pólizas de Seguro (Cash Values)'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 4).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 4)
@@ -241,7 +241,7 @@ Partial Public Class frmNegocios
         End If
 
         'Muebles y enseres
-        If Not Integer.TryParse(dgActivos(1, 5).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 5).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Muebles y Enseres'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 5).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 5)
@@ -251,7 +251,7 @@ Partial Public Class frmNegocios
         End If
 
         'Vehículos de motor
-        If Not Integer.TryParse(dgActivos(1, 6).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 6).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Vehículos de Motor'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 6).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 6)
@@ -261,7 +261,7 @@ Partial Public Class frmNegocios
         End If
 
         'Inventario
-        If Not Integer.TryParse(dgActivos(1, 7).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 7).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Inventario'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 7).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 7)
@@ -271,7 +271,7 @@ Partial Public Class frmNegocios
         End If
 
         'Gastos Pagados por Adelantado
-        If Not Integer.TryParse(dgActivos(1, 8).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 8).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Gastos Pagados por Adelantado'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 8).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 8)
@@ -281,7 +281,7 @@ Partial Public Class frmNegocios
         End If
 
         'Maquinaria y Equipo
-        If Not Integer.TryParse(dgActivos(1, 9).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 9).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Maquinaria y Equipo'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 9).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 9)
@@ -291,7 +291,7 @@ Partial Public Class frmNegocios
         End If
 
         'Mejoras a la Propiedad
-        If Not Integer.TryParse(dgActivos(1, 10).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 10).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Mejoras a la Propiedad'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 10).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 10)
@@ -301,7 +301,7 @@ Partial Public Class frmNegocios
         End If
 
         'Edificio
-        If Not Integer.TryParse(dgActivos(1, 11).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 11).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Edificio'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 11).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 11)
@@ -311,7 +311,7 @@ Partial Public Class frmNegocios
         End If
 
         'Otros Activos Corrientes
-        If Not Integer.TryParse(dgActivos(1, 12).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 12).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Otros Activos Corrientes'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 12).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 12)
@@ -321,7 +321,7 @@ Partial Public Class frmNegocios
         End If
 
         'Otros Activos Equipo
-        If Not Integer.TryParse(dgActivos(1, 13).Value, intTest) Then
+        If Not Integer.TryParse(dgActivos(1, 13).FormattedValue, intTest) Then
             MsgBox("Debe escribir un número entero en la cantidad del activo 'Otros Activos Equipo'.", MsgBoxStyle.Exclamation, "Negocios")
             dgActivos(1, 13).Value = 0
             dgActivos.CurrentCell = dgActivos(1, 13)

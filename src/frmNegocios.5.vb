@@ -275,13 +275,13 @@ Partial Public Class frmNegocios
 
 
                 ' Sums column 1 of the 43 detail rows (0 to 42) for each year. The cells hold the
-                ' subitem strings just loaded, and the addition converts them to numbers. The
-                ' running total is an Integer, so each step is rounded. For example, "10.4" plus
-                ' "10.4" gives 10, then 20.
+                ' subitem strings just loaded, and Val converts them to numbers, a blank one to 0.
+                ' The running total is an Integer, so each step is rounded. For example, "10.4"
+                ' plus "10.4" gives 10, then 20.
                 For i = 0 To 42
-                    intGastos += frmD.dgGastos.Item(1, i).Value
-                    intGastosAnt += frmD.dgGastoAnt.Item(1, i).Value
-                    intGastosAntAnt += frmD.dgGastoAntAnt.Item(1, i).Value
+                    intGastos += Val(frmD.dgGastos.Item(1, i).Value)
+                    intGastosAnt += Val(frmD.dgGastoAnt.Item(1, i).Value)
+                    intGastosAntAnt += Val(frmD.dgGastoAntAnt.Item(1, i).Value)
                 Next
 
                 ' Adds the six extra-expense amounts to each year's total. Total = 43 grid rows +
@@ -308,10 +308,10 @@ Partial Public Class frmNegocios
 
                 ' Leaves only the selected year's sales, expense and cost boxes editable, along
                 ' with that year's detail grid and extra-expense group. This mirrors the save,
-                ' which writes back only the selected tab's year. The tab index is read at the
-                ' moment edit starts, and again at save, so the tab must not change in between for
-                ' the two to agree.
-                Select Case tabAños.SelectedIndex
+                ' which writes back only this year. The tab index is kept as edit starts, so the
+                ' save agrees with it even if another tab is selected in between.
+                intAñoEdit = tabAños.SelectedIndex
+                Select Case intAñoEdit
                     Case 0
                         ' Tab 0 is the current year. The previous and the year-before columns are
                         ' locked.
@@ -397,12 +397,12 @@ Partial Public Class frmNegocios
                 lvNegocioAnt.Items.Item(intIndiceLocal).SubItems(5).Text = Trim(txtDeudasLargoPlazo.Text)
                 lvNegocioAntAnt.Items.Item(intIndiceLocal).SubItems(5).Text = Trim(txtDeudasLargoPlazo.Text)
 
-                ' Only the year on the selected tab has its sales, expenses, cost and expense
-                ' detail written back. The other two years keep what they had, even though their
-                ' values were loaded into the inputs. The locking by tab in the load branch must
-                ' match this case for case. Otherwise edits made in a year's inputs would be
-                ' silently dropped.
-                Select Case tabAños.SelectedIndex
+                ' Only the year whose tab was selected when editing began has its sales,
+                ' expenses, cost and expense detail written back. The other two years keep what
+                ' they had, even though their values were loaded into the inputs. The locking by
+                ' tab in the load branch must match this case for case. Otherwise edits made in a
+                ' year's inputs would be silently dropped.
+                Select Case intAñoEdit
                     Case 0
                         lvNegocios.Items.Item(intIndiceLocal).SubItems(6).Text = Trim(txtVentasNetas.Text)
                         lvNegocios.Items.Item(intIndiceLocal).SubItems(7).Text = Trim(txtGastos.Text)

@@ -234,6 +234,10 @@ Partial Public Class frmNegocios
     ''' </summary>
     Dim blnEdit As Boolean
     ''' <summary>
+    ''' The year tab selected when editing began; the save writes back that year.
+    ''' </summary>
+    Dim intAñoEdit As Integer
+    ''' <summary>
     ''' Declared with Dim, so the field is Private. Without WithEvents, no Handles clause can name
     ''' it, and any events of frmGastosNegocio must be wired with AddHandler. It is created with
     ''' this form, so it exists before frmNegocios_Load shows it.

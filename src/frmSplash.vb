@@ -144,6 +144,7 @@ Public Class frmSplash
         End If
 
         Me.Region = New Region(RegionPath)
+        RegionPath.Dispose()
 
     End Sub
 

@@ -27,8 +27,10 @@ Public Class DocumentosTests
     Public Sub LaCartaDeCompromisoDeUnaRevisionLlevaSusServiciosYHonorarios()
         EnUI(Sub()
                  Dim frmPrincipal As frmMain = Cliente("Revisión")
+                 Dim blnServiciosALaVista As Boolean
                  Responder(Dialogo(Of frmEngage)(Sub(f)
-                                                     f.nudFees.Value = 1500
+                                                     blnServiciosALaVista = f.gbServicios.Visible AndAlso f.gbServicios.Enabled AndAlso f.Panel1.ClientRectangle.Contains(f.gbServicios.Bounds)
+                                                     f.nudFees.Value = 987654.32D
                                                      f.chkIncluir.Checked = True
                                                      f.txtServicios.Text = "We will also prepare your income tax return."
                                                      Pulsar(f.cmdSubmit)
@@ -37,7 +39,8 @@ Public Class DocumentosTests
                  Assert.Contains("Dear Mrs. Ana Rivera:", strCarta)
                  Assert.Contains("      1.  We will review, from information you provide, your statement of financial condition as of February 29, 1876", strCarta)
                  Assert.Contains("      2.  We will also prepare your income tax return.", strCarta)
-                 Assert.Contains("Our fee for these services will be $1,500.00.", strCarta)
+                 Assert.True(blnServiciosALaVista)
+                 Assert.Contains("Our fee for these services will be $987,654.32.", strCarta)
                  Assert.Contains("Pérez & Asociados" & vbCrLf & "License No. CPA-1234", strCarta)
              End Sub)
     End Sub

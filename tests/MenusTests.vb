@@ -8,12 +8,15 @@ Public Class MenusTests
         EnUI(Sub()
                  Dim frmPrincipal As frmMain = Principal()
                  File.WriteAllLines("c:/ObviZo/EFP/info.txt", {"", "", "", "", "", "", "", "", "", "CPA", "/datos"})
-                 Responder(Dialogo(Of frmDataPath)(Sub(frmRuta)
-                                                      Assert.Equal("/datos", frmRuta.txtPath.Text)
+                 Dim strTrasCancelar As String = Nothing
+                 Responder(Dialogo(Of frmDataPath)(Sub(frmRuta) Pulsar(frmRuta.cmdDialog)), "Cancel",
+                           Dialogo(Of frmDataPath)(Sub(frmRuta)
+                                                      strTrasCancelar = frmRuta.txtPath.Text
                                                       frmRuta.txtPath.Text = "/otro"
                                                       Pulsar(frmRuta.cmdSave)
                                                   End Sub), "OK")
                  frmPrincipal.DfgToolStripMenuItem.PerformClick()
+                 Assert.Equal("/datos", strTrasCancelar)
                  Assert.Equal({"Demo|El Demo no permite cambiar el directorio por defecto ('data path')."}, lstMensajes)
                  Assert.Equal("/datos", File.ReadAllLines("c:/ObviZo/EFP/info.txt")(10))
              End Sub)

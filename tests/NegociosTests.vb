@@ -22,4 +22,24 @@ Public Class NegociosTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub UnaCantidadBorradaEnElDetalleDeGastosSePideDeNuevo()
+        EnUI(Sub()
+                 Dim frmN As frmNegocios = Hijo(Of frmNegocios)(Principal())
+                 Dim objCelda As Object = Nothing
+                 ' A cleared cell holds DBNull.Value, as .NET's grid leaves it.
+                 Responder(Dialogo(Of frmGastosNegocio)(Sub(frmG)
+                                                            frmG.dgGastos(1, 3).Value = DBNull.Value
+                                                            Pulsar(frmG.cmdSubmit)
+                                                        End Sub), "OK",
+                           Dialogo(Of frmGastosNegocio)(Sub(frmG)
+                                                            objCelda = frmG.dgGastos(1, 3).Value
+                                                            Pulsar(frmG.cmdSubmit)
+                                                        End Sub))
+                 frmN.cmdDetalleG.PerformClick()
+                 Assert.Equal({"Negocios|Debe escribir un número entero en la cantidad del gasto 'Primas de Seguros 2025'."}, lstMensajes)
+                 Assert.Equal(0, objCelda)
+             End Sub)
+    End Sub
+
 End Class

@@ -36,6 +36,7 @@ Public Class PantallasTests
                  Assert.False(frmN.txtVentasNetas.Enabled)
                  frmN.txtVentasNetasAnt.Text = "45000"
                  frmN.txtDescripcion.Text = "Colmado y panadería"
+                 frmN.tabAños.SelectedIndex = 2
                  frmN.cmdEdit.PerformClick()
                  Assert.Equal("45000", frmN.lvNegocioAnt.Items(0).SubItems(6).Text)
                  Assert.Equal("50000", frmN.lvNegocios.Items(0).SubItems(6).Text)
