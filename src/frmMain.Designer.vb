@@ -29,14 +29,14 @@ Partial Class frmMain
         Me.cmdInfo = New System.Windows.Forms.Button()
         Me.mnuMain = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DfgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DataPathToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -164,16 +164,16 @@ Partial Class frmMain
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NToolStripMenuItem, Me.ToolStripSeparator1, Me.OpenToolStripMenuItem, Me.ToolStripSeparator2, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.ToolStripSeparator1, Me.OpenToolStripMenuItem, Me.ToolStripSeparator2, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
         '
-        'NToolStripMenuItem
+        'NewToolStripMenuItem
         '
-        Me.NToolStripMenuItem.Name = "NToolStripMenuItem"
-        Me.NToolStripMenuItem.Size = New System.Drawing.Size(212, 22)
-        Me.NToolStripMenuItem.Text = "Nuevo / New"
+        Me.NewToolStripMenuItem.Name = "NewToolStripMenuItem"
+        Me.NewToolStripMenuItem.Size = New System.Drawing.Size(212, 22)
+        Me.NewToolStripMenuItem.Text = "Nuevo / New"
         '
         'ToolStripSeparator1
         '
@@ -205,16 +205,16 @@ Partial Class frmMain
         '
         'EditToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DfgToolStripMenuItem, Me.ToolStripSeparator3, Me.InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem})
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataPathToolStripMenuItem, Me.ToolStripSeparator3, Me.InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem})
         Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
         Me.EditToolStripMenuItem.Size = New System.Drawing.Size(39, 20)
         Me.EditToolStripMenuItem.Text = "Edit"
         '
-        'DfgToolStripMenuItem
+        'DataPathToolStripMenuItem
         '
-        Me.DfgToolStripMenuItem.Name = "DfgToolStripMenuItem"
-        Me.DfgToolStripMenuItem.Size = New System.Drawing.Size(312, 22)
-        Me.DfgToolStripMenuItem.Text = "Directorio por Defecto / Data Path"
+        Me.DataPathToolStripMenuItem.Name = "DataPathToolStripMenuItem"
+        Me.DataPathToolStripMenuItem.Size = New System.Drawing.Size(312, 22)
+        Me.DataPathToolStripMenuItem.Text = "Directorio por Defecto / Data Path"
         '
         'ToolStripSeparator3
         '
@@ -386,14 +386,14 @@ Partial Class frmMain
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DfgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DataPathToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmdNegocios As System.Windows.Forms.Button
     Friend WithEvents diaSave As System.Windows.Forms.SaveFileDialog
     Friend WithEvents diaOpen As System.Windows.Forms.OpenFileDialog
     Friend WithEvents cmdCreate As System.Windows.Forms.Button
     Friend WithEvents cmdCrear As System.Windows.Forms.Button
-    Friend WithEvents NToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Helpi As System.Windows.Forms.HelpProvider

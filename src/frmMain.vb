@@ -132,7 +132,7 @@ Public Class frmMain
         frm6.ShowDialog()
     End Sub
 
-    Private Sub DfgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DfgToolStripMenuItem.Click
+    Private Sub DataPathToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataPathToolStripMenuItem.Click
         frm7.ShowDialog()
     End Sub
 
@@ -1410,7 +1410,7 @@ Public Class frmMain
     ''' The form is reset only when one of the four personal fields has text. If all four are blank,
     ''' nothing is cleared and the current document path is kept.
     ''' </summary>
-    Private Sub NToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NToolStripMenuItem.Click
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         Dim intRes As Integer
         If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")

@@ -17,7 +17,7 @@ Public Class ArchivoTests
                  Assert.Equal("IP***", File.ReadAllLines(strRuta)(0))
 
                  Responder("No")
-                 frmPrincipal.NToolStripMenuItem.PerformClick()
+                 frmPrincipal.NewToolStripMenuItem.PerformClick()
                  Assert.Equal("", Hijo(Of frmInfoPersonal)(frmPrincipal).nombre_txt.Text)
                  Assert.Equal(0, frmN.lvNegocios.Items.Count)
 
@@ -91,7 +91,7 @@ Public Class ArchivoTests
                  Dim frmP As frmInfoPersonal = Hijo(Of frmInfoPersonal)(frmPrincipal)
                  CarpetaDeDatos()
                  Responder("Yes", "Cancel", "OK")
-                 frmPrincipal.NToolStripMenuItem.PerformClick()
+                 frmPrincipal.NewToolStripMenuItem.PerformClick()
                  Assert.Equal("Ana", frmP.nombre_txt.Text)
                  ' The last Cancel would answer the open dialog, which must not come.
                  Responder("Yes", "Cancel", "OK", "Cancel")

@@ -15,7 +15,7 @@ Public Class MenusTests
                                                       frmRuta.txtPath.Text = "/otro"
                                                       Pulsar(frmRuta.cmdSave)
                                                   End Sub), "OK")
-                 frmPrincipal.DfgToolStripMenuItem.PerformClick()
+                 frmPrincipal.DataPathToolStripMenuItem.PerformClick()
                  Assert.Equal("/datos", strTrasCancelar)
                  Assert.Equal({"Demo|El Demo no permite cambiar el directorio por defecto ('data path')."}, lstMensajes)
                  Assert.Equal("/datos", File.ReadAllLines("c:/ObviZo/EFP/info.txt")(10))
