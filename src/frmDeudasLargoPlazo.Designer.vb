@@ -26,7 +26,7 @@ Partial Class frmDeudasLargoPlazo
         Me.optPersonal = New System.Windows.Forms.RadioButton()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.nupPorciento = New System.Windows.Forms.NumericUpDown()
-        Me.txtPorciento = New System.Windows.Forms.Label()
+        Me.lblPorciento = New System.Windows.Forms.Label()
         Me.txtBalance = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtVencimiento = New System.Windows.Forms.TextBox()
@@ -100,7 +100,7 @@ Partial Class frmDeudasLargoPlazo
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.nupPorciento)
-        Me.GroupBox2.Controls.Add(Me.txtPorciento)
+        Me.GroupBox2.Controls.Add(Me.lblPorciento)
         Me.GroupBox2.Controls.Add(Me.txtBalance)
         Me.GroupBox2.Controls.Add(Me.Label2)
         Me.GroupBox2.Controls.Add(Me.txtVencimiento)
@@ -125,15 +125,15 @@ Partial Class frmDeudasLargoPlazo
         Me.nupPorciento.TabIndex = 16
         Me.nupPorciento.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
-        'txtPorciento
+        'lblPorciento
         '
-        Me.txtPorciento.AutoSize = True
-        Me.txtPorciento.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtPorciento.Location = New System.Drawing.Point(34, 103)
-        Me.txtPorciento.Name = "txtPorciento"
-        Me.txtPorciento.Size = New System.Drawing.Size(108, 13)
-        Me.txtPorciento.TabIndex = 14
-        Me.txtPorciento.Text = "Porciento de Interés :"
+        Me.lblPorciento.AutoSize = True
+        Me.lblPorciento.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPorciento.Location = New System.Drawing.Point(34, 103)
+        Me.lblPorciento.Name = "lblPorciento"
+        Me.lblPorciento.Size = New System.Drawing.Size(108, 13)
+        Me.lblPorciento.TabIndex = 14
+        Me.lblPorciento.Text = "Porciento de Interés :"
         '
         'txtBalance
         '
@@ -289,7 +289,7 @@ Partial Class frmDeudasLargoPlazo
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents txtVencimiento As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents txtPorciento As System.Windows.Forms.Label
+    Friend WithEvents lblPorciento As System.Windows.Forms.Label
     Friend WithEvents txtBalance As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents lvDeudas As System.Windows.Forms.ListView

@@ -30,7 +30,7 @@ Partial Class frmIngresos
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.optConyuge = New System.Windows.Forms.RadioButton()
         Me.optPrincipal = New System.Windows.Forms.RadioButton()
-        Me.includebiz1p_box = New System.Windows.Forms.GroupBox()
+        Me.gbDetalles = New System.Windows.Forms.GroupBox()
         Me.txtIngresos = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtPuesto = New System.Windows.Forms.TextBox()
@@ -49,7 +49,7 @@ Partial Class frmIngresos
         Me.cmdAdd = New System.Windows.Forms.Button()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.GroupBox2.SuspendLayout()
-        Me.includebiz1p_box.SuspendLayout()
+        Me.gbDetalles.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -133,23 +133,23 @@ Partial Class frmIngresos
         Me.optPrincipal.Text = "Individuo Principal"
         Me.optPrincipal.UseVisualStyleBackColor = True
         '
-        'includebiz1p_box
+        'gbDetalles
         '
-        Me.includebiz1p_box.Controls.Add(Me.txtIngresos)
-        Me.includebiz1p_box.Controls.Add(Me.Label3)
-        Me.includebiz1p_box.Controls.Add(Me.txtPuesto)
-        Me.includebiz1p_box.Controls.Add(Me.Label1)
-        Me.includebiz1p_box.Controls.Add(Me.txtLugar)
-        Me.includebiz1p_box.Controls.Add(Me.Label5)
-        Me.includebiz1p_box.Controls.Add(Me.txtNombre)
-        Me.includebiz1p_box.Controls.Add(Me.Label2)
-        Me.includebiz1p_box.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.includebiz1p_box.Location = New System.Drawing.Point(214, 12)
-        Me.includebiz1p_box.Name = "includebiz1p_box"
-        Me.includebiz1p_box.Size = New System.Drawing.Size(380, 169)
-        Me.includebiz1p_box.TabIndex = 35
-        Me.includebiz1p_box.TabStop = False
-        Me.includebiz1p_box.Text = "Detalles"
+        Me.gbDetalles.Controls.Add(Me.txtIngresos)
+        Me.gbDetalles.Controls.Add(Me.Label3)
+        Me.gbDetalles.Controls.Add(Me.txtPuesto)
+        Me.gbDetalles.Controls.Add(Me.Label1)
+        Me.gbDetalles.Controls.Add(Me.txtLugar)
+        Me.gbDetalles.Controls.Add(Me.Label5)
+        Me.gbDetalles.Controls.Add(Me.txtNombre)
+        Me.gbDetalles.Controls.Add(Me.Label2)
+        Me.gbDetalles.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gbDetalles.Location = New System.Drawing.Point(214, 12)
+        Me.gbDetalles.Name = "gbDetalles"
+        Me.gbDetalles.Size = New System.Drawing.Size(380, 169)
+        Me.gbDetalles.TabIndex = 35
+        Me.gbDetalles.TabStop = False
+        Me.gbDetalles.Text = "Detalles"
         '
         'txtIngresos
         '
@@ -331,15 +331,15 @@ Partial Class frmIngresos
         Me.Controls.Add(Me.cmdAdd)
         Me.Controls.Add(Me.lvIngresos)
         Me.Controls.Add(Me.GroupBox2)
-        Me.Controls.Add(Me.includebiz1p_box)
+        Me.Controls.Add(Me.gbDetalles)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmIngresos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "frmIngresos"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
-        Me.includebiz1p_box.ResumeLayout(False)
-        Me.includebiz1p_box.PerformLayout()
+        Me.gbDetalles.ResumeLayout(False)
+        Me.gbDetalles.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.ResumeLayout(False)
@@ -353,7 +353,7 @@ Partial Class frmIngresos
     Friend WithEvents GroupBox2 As GroupBox
     Friend WithEvents optConyuge As RadioButton
     Friend WithEvents optPrincipal As RadioButton
-    Friend WithEvents includebiz1p_box As GroupBox
+    Friend WithEvents gbDetalles As GroupBox
     Friend WithEvents Label5 As Label
     Friend WithEvents txtNombre As TextBox
     Friend WithEvents Label2 As Label

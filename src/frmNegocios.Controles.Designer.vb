@@ -1,7 +1,7 @@
 Partial Class frmNegocios
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents includebiz1p_box As GroupBox
+    Friend WithEvents gbInformacion As GroupBox
     Friend WithEvents cbPueblo As ComboBox
     Friend WithEvents txtDescripcion As TextBox
     Friend WithEvents Label5 As Label
@@ -11,7 +11,7 @@ Partial Class frmNegocios
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents GroupBox2 As GroupBox
     Friend WithEvents txtCosto As TextBox
-    Friend WithEvents txtCostoVentas As Label
+    Friend WithEvents lblCostoVentas As Label
     Friend WithEvents txtGastos As TextBox
     Friend WithEvents Label9 As Label
     Friend WithEvents txtVentasNetas As TextBox

@@ -9,7 +9,7 @@ Partial Class frmNegocios
         Me.components = New System.ComponentModel.Container()
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.includebiz1p_box = New System.Windows.Forms.GroupBox()
+        Me.gbInformacion = New System.Windows.Forms.GroupBox()
         Me.cbPueblo = New System.Windows.Forms.ComboBox()
         Me.txtDescripcion = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -24,7 +24,7 @@ Partial Class frmNegocios
         Me.optCorporacion = New System.Windows.Forms.RadioButton()
         Me.optPropio = New System.Windows.Forms.RadioButton()
         Me.txtCosto = New System.Windows.Forms.TextBox()
-        Me.txtCostoVentas = New System.Windows.Forms.Label()
+        Me.lblCostoVentas = New System.Windows.Forms.Label()
         Me.txtGastos = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.txtVentasNetas = New System.Windows.Forms.TextBox()
@@ -295,7 +295,7 @@ Partial Class frmNegocios
         Me.ColumnHeader114 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader171 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader172 = New System.Windows.Forms.ColumnHeader()
-        Me.includebiz1p_box.SuspendLayout()
+        Me.gbInformacion.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         CType(Me.dgActivos, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
@@ -309,21 +309,21 @@ Partial Class frmNegocios
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'includebiz1p_box
+        'gbInformacion
         '
-        Me.includebiz1p_box.Controls.Add(Me.cbPueblo)
-        Me.includebiz1p_box.Controls.Add(Me.txtDescripcion)
-        Me.includebiz1p_box.Controls.Add(Me.Label5)
-        Me.includebiz1p_box.Controls.Add(Me.Label4)
-        Me.includebiz1p_box.Controls.Add(Me.txtNombre)
-        Me.includebiz1p_box.Controls.Add(Me.Label2)
-        Me.includebiz1p_box.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.includebiz1p_box.Location = New System.Drawing.Point(12, 8)
-        Me.includebiz1p_box.Name = "includebiz1p_box"
-        Me.includebiz1p_box.Size = New System.Drawing.Size(334, 134)
-        Me.includebiz1p_box.TabIndex = 2
-        Me.includebiz1p_box.TabStop = False
-        Me.includebiz1p_box.Text = "Información General"
+        Me.gbInformacion.Controls.Add(Me.cbPueblo)
+        Me.gbInformacion.Controls.Add(Me.txtDescripcion)
+        Me.gbInformacion.Controls.Add(Me.Label5)
+        Me.gbInformacion.Controls.Add(Me.Label4)
+        Me.gbInformacion.Controls.Add(Me.txtNombre)
+        Me.gbInformacion.Controls.Add(Me.Label2)
+        Me.gbInformacion.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gbInformacion.Location = New System.Drawing.Point(12, 8)
+        Me.gbInformacion.Name = "gbInformacion"
+        Me.gbInformacion.Size = New System.Drawing.Size(334, 134)
+        Me.gbInformacion.TabIndex = 2
+        Me.gbInformacion.TabStop = False
+        Me.gbInformacion.Text = "Información General"
         '
         'cbPueblo
         '
@@ -491,15 +491,15 @@ Partial Class frmNegocios
         Me.txtCosto.TabIndex = 29
         Me.txtCosto.Text = "0"
         '
-        'txtCostoVentas
+        'lblCostoVentas
         '
-        Me.txtCostoVentas.AutoSize = True
-        Me.txtCostoVentas.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtCostoVentas.Location = New System.Drawing.Point(3, 55)
-        Me.txtCostoVentas.Name = "txtCostoVentas"
-        Me.txtCostoVentas.Size = New System.Drawing.Size(88, 13)
-        Me.txtCostoVentas.TabIndex = 28
-        Me.txtCostoVentas.Text = "Costo de Ventas:"
+        Me.lblCostoVentas.AutoSize = True
+        Me.lblCostoVentas.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCostoVentas.Location = New System.Drawing.Point(3, 55)
+        Me.lblCostoVentas.Name = "lblCostoVentas"
+        Me.lblCostoVentas.Size = New System.Drawing.Size(88, 13)
+        Me.lblCostoVentas.TabIndex = 28
+        Me.lblCostoVentas.Text = "Costo de Ventas:"
         '
         'txtGastos
         '
@@ -1003,7 +1003,7 @@ Partial Class frmNegocios
         Me.Panel3.Controls.Add(Me.txtVentasNetas)
         Me.Panel3.Controls.Add(Me.txtCosto)
         Me.Panel3.Controls.Add(Me.Label8)
-        Me.Panel3.Controls.Add(Me.txtCostoVentas)
+        Me.Panel3.Controls.Add(Me.lblCostoVentas)
         Me.Panel3.Controls.Add(Me.Label9)
         Me.Panel3.Controls.Add(Me.txtGastos)
         Me.Panel3.Location = New System.Drawing.Point(3, 3)
@@ -1884,13 +1884,13 @@ Partial Class frmNegocios
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.includebiz1p_box)
+        Me.Controls.Add(Me.gbInformacion)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmNegocios"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "frmNegocios"
-        Me.includebiz1p_box.ResumeLayout(False)
-        Me.includebiz1p_box.PerformLayout()
+        Me.gbInformacion.ResumeLayout(False)
+        Me.gbInformacion.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)
         CType(Me.dgActivos, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
