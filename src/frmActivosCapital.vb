@@ -108,11 +108,11 @@ Public Class frmActivosCapital
             Return
         End If
 
-        Dim vari As Integer
+        Dim intValor As Integer
 
         ' Base and FMV must be whole numbers that fit in Integer. With the current culture,
         ' "1,500" or "1500.50" fail the parse and the field is cleared.
-        If Not Integer.TryParse(txtBase.Text, vari) Then
+        If Not Integer.TryParse(txtBase.Text, intValor) Then
             MsgBox("Debe escribir un número entero en el campo 'Base'.", MsgBoxStyle.Exclamation, "Activos de Capital")
             txtBase.Text = ""
             txtBase.Focus()
@@ -120,7 +120,7 @@ Public Class frmActivosCapital
             Return
         End If
 
-        If Not Integer.TryParse(txtFMV.Text, vari) Then
+        If Not Integer.TryParse(txtFMV.Text, intValor) Then
             MsgBox("Debe escribir un número entero en el campo 'FMV'.", MsgBoxStyle.Exclamation, "Activos de Capital")
             txtFMV.Text = ""
             txtFMV.Focus()
@@ -268,11 +268,11 @@ Public Class frmActivosCapital
             lvActivosCapital.Enabled = False
 
 
-            Dim intArma As String = lvActivosCapital.Items(intIndiceLocal).Text
+            Dim strTipo As String = lvActivosCapital.Items(intIndiceLocal).Text
 
             ' These strings must match the ones written by Add and by save exactly. Text that
             ' matches no case leaves the current option unchanged.
-            Select Case intArma        'Determina cual de los tipos de activos de capital, esta seleccionado en el "ListView" y lo carga en el "Groupbox1"
+            Select Case strTipo        'Determina cual de los tipos de activos de capital, esta seleccionado en el "ListView" y lo carga en el "Groupbox1"
                 'y en el "Groupbox2" la información de valores del mismo.
                 Case "Residencia"
                     optResidencia.Checked = True

@@ -14,9 +14,9 @@ Public Class frmEngage
     End Sub
 
     Private Sub cmdSubmit_Click(sender As Object, e As EventArgs) Handles cmdSubmit.Click
-        sngFees = CDec(nudFees.Value)
+        decFees = nudFees.Value
         If chkIncluir.Checked = True Then
-            ' A blank paragraph keeps the dialog open; sngFees has already been stored.
+            ' A blank paragraph keeps the dialog open; decFees has already been stored.
             If Trim(txtServicios.Text) = "" Then
                 MsgBox("Complete la información de servicios profesionales.", vbExclamation, "Engagement Letter")
                 Exit Sub

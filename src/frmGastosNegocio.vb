@@ -543,7 +543,7 @@ Public Class frmGastosNegocio
     ''' an Integer. For example, Salarios 1000 plus Renta 500, with every other cell 0, plus one
     ''' described extra of 200, gives 1700.
     ''' </summary>
-    Private Function SumaGastos(dgGasto As DataGridView, nudGast1 As Integer, nudGast2 As Integer, nudGast3 As Integer, nudGast4 As Integer, nudGast5 As Integer, nudGast6 As Integer)
+    Private Function SumaGastos(dgGasto As DataGridView, intGasto1 As Integer, intGasto2 As Integer, intGasto3 As Integer, intGasto4 As Integer, intGasto5 As Integer, intGasto6 As Integer)
         Dim i As Integer
         Dim suma As Integer
         ' The bound must match the 43 rows added by Grid. A lower bound silently drops categories
@@ -552,12 +552,12 @@ Public Class frmGastosNegocio
             suma = suma + dgGasto.Rows(i).Cells(1).Value
         Next
 
-        suma = suma + nudGast1
-        suma = suma + nudGast2
-        suma = suma + nudGast3
-        suma = suma + nudGast4
-        suma = suma + nudGast5
-        suma = suma + nudGast6
+        suma = suma + intGasto1
+        suma = suma + intGasto2
+        suma = suma + intGasto3
+        suma = suma + intGasto4
+        suma = suma + intGasto5
+        suma = suma + intGasto6
 
         ' The total is held in an Integer.
         Return suma

@@ -309,7 +309,7 @@ Partial Public Class frmMain
             "We will provide the following services:" & vbCrLf & vbCrLf &
             "      1.  We will " & strTrabajo & ", from information you provide, your statement of financial condition as of " & Fecha(1, "English") & " and the related notes." & vbNewLine & vbNewLine &
             strServicios & vbCrLf &
-            "Our fee for these services will be " & Format(sngFees, "$#,##0.00") & "." & vbCrLf & vbCrLf &
+            "Our fee for these services will be " & Format(decFees, "$#,##0.00") & "." & vbCrLf & vbCrLf &
             "If this letter correctly expresses your understanding, please sign below and return a copy to us." & vbCrLf & vbCrLf &
             "Sincerely," & vbCrLf & vbCrLf & strInfo(0) & vbCrLf & "License No. " & strInfo(8) & vbCrLf & vbCrLf &
             "Accepted by:" & vbCrLf & vbCrLf & "______________________________" & vbCrLf & strCliente & vbCrLf & "Date: ________________" & vbCrLf)
@@ -347,8 +347,8 @@ Partial Public Class frmMain
             Idioma(strIdioma, "FACTURA", "INVOICE") & vbCrLf & Idioma(strIdioma, "Fecha: ", "Date: ") & Fecha(2, strIdioma) & vbCrLf & vbCrLf &
             Idioma(strIdioma, "Cliente: ", "Client: ") & strSaludo & " " & Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text) & vbCrLf & Trim(frm.pueblo.Text) & vbCrLf & vbCrLf &
             Idioma(strIdioma, "Servicio", "Service").PadRight(90) & Idioma(strIdioma, "Cantidad", "Amount").PadLeft(15) & vbCrLf &
-            strServicio.PadRight(90) & Format(sngFees2, "$#,##0.00").PadLeft(15) & vbCrLf & vbCrLf &
-            "Total".PadRight(90) & Format(sngFees2, "$#,##0.00").PadLeft(15) & vbCrLf)
+            strServicio.PadRight(90) & Format(decFeesFactura, "$#,##0.00").PadLeft(15) & vbCrLf & vbCrLf &
+            "Total".PadRight(90) & Format(decFeesFactura, "$#,##0.00").PadLeft(15) & vbCrLf)
     End Sub
 
     ''' <summary>

@@ -70,11 +70,11 @@ Partial Public Class frmNegocios
 
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        ' b starts True, so the entry is saved and the window cleared unless Validacion turns it
-        ' False.
-        Dim b As Boolean = True
-        Validacion(b)
-        If b Then
+        ' blnValid starts True, so the entry is saved and the window cleared unless Validacion turns
+        ' it False.
+        Dim blnValid As Boolean = True
+        Validacion(blnValid)
+        If blnValid Then
             Call Add()
             Call LimpiarTope()
         End If

@@ -12,8 +12,8 @@ Module proc_generales
     Public strTemplate As String
     Public strMensaje As String
     Public strVersion As String
-    Public sngFees As Decimal
-    Public sngFees2 As Decimal
+    Public decFees As Decimal
+    Public decFeesFactura As Decimal
     Public strServicios As String
     Public intGastos As Integer
     Public intGastosAnt As Integer
