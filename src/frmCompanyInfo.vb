@@ -35,28 +35,17 @@ Public Class frmCompanyInfo
         Try
             Using sr As New StreamReader("c:\ObviZo\EFP\info.txt")
 
-                Dim str As String
-                str = sr.ReadLine
-                info_co.Text = str
-                str = sr.ReadLine
-                info_dir1.Text = str
-                str = sr.ReadLine
-                info_dir2.Text = str
-                str = sr.ReadLine
-                info_ciudad.Text = str
-                str = sr.ReadLine
-                info_pais.Text = str
-                str = sr.ReadLine
-                info_zip.Text = str
-                str = sr.ReadLine
-                info_tel.Text = str
-                str = sr.ReadLine
-                info_fax.Text = str
-                str = sr.ReadLine
-                info_lic.Text = str
-                str = sr.ReadLine
+                info_co.Text = sr.ReadLine
+                info_dir1.Text = sr.ReadLine
+                info_dir2.Text = sr.ReadLine
+                info_ciudad.Text = sr.ReadLine
+                info_pais.Text = sr.ReadLine
+                info_zip.Text = sr.ReadLine
+                info_tel.Text = sr.ReadLine
+                info_fax.Text = sr.ReadLine
+                info_lic.Text = sr.ReadLine
                 ' Anything but exactly "Contador", including a missing line, selects CPA.
-                If str = "Contador" Then
+                If sr.ReadLine = "Contador" Then
                     optContador.Checked = True
                     lblNombre.Text = "Nombre del Contador:"
                 Else

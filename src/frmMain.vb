@@ -62,11 +62,10 @@ Public Class frmMain
         ' Data in the other forms alone does not trigger it.
         If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")
-            ' MsgBox returns 2 for Cancel and 6 for Yes. Cancel keeps the window open, and No
-            ' closes it without saving.
-            If intRes = 2 Then
+            ' Cancel keeps the window open, and No closes it without saving.
+            If intRes = MsgBoxResult.Cancel Then
                 e.Cancel = True
-            ElseIf intRes = 6 Then
+            ElseIf intRes = MsgBoxResult.Yes Then
                 MenuSalvar()
                 If blnDispose = False Then
                     e.Cancel = True
@@ -141,33 +140,32 @@ Public Class frmMain
         Dim intRes As Integer
         If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")
-            ' A Cancel answer (2) aborts the open. A Yes answer (6) saves first, and a save that
-            ' fails validation or is cancelled aborts it too.
-            If intRes = 2 Then
+            ' A Cancel answer aborts the open. A Yes answer saves first, and a save that fails
+            ' validation or is cancelled aborts it too.
+            If intRes = MsgBoxResult.Cancel Then
                 Exit Sub
-            ElseIf intRes = 6 Then
+            ElseIf intRes = MsgBoxResult.Yes Then
                 blnDispose = True
                 MenuSalvar()
                 If blnDispose = False Then Exit Sub
             End If
         End If
 
-        Dim stempp(9) As String
         Try
             ' The eleventh line of info.txt holds the folder the dialog starts in, and the ten
             ' lines before it are read to reach it. A missing or short file is ignored, and the
             ' dialog opens at its default folder.
             Using sr As New IO.StreamReader("c:\ObviZo\EFP\info.txt")
-                stempp(0) = sr.ReadLine
-                stempp(1) = sr.ReadLine
-                stempp(2) = sr.ReadLine
-                stempp(3) = sr.ReadLine
-                stempp(4) = sr.ReadLine
-                stempp(5) = sr.ReadLine
-                stempp(6) = sr.ReadLine
-                stempp(7) = sr.ReadLine
-                stempp(8) = sr.ReadLine
-                stempp(9) = sr.ReadLine
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
                 diaOpen.InitialDirectory = sr.ReadLine()
                 sr.Close()
             End Using
@@ -666,7 +664,7 @@ Public Class frmMain
         End If
         ' Int32.TryParse accepts only whole numbers, with optional surrounding spaces. "1500"
         ' passes, while "1,500", "10.50" and an empty cell fail.
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 0).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 0).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Efectivo'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             ' The failing cell is reset to 0 and opened for editing, so the user retypes the value
@@ -678,7 +676,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 1).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 1).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Certificados de Depósito'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 1).Value = 0
@@ -688,7 +686,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 2).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 2).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Cuentas por Cobrar'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 2).Value = 0
@@ -698,7 +696,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 3).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 3).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Pólizas de Seguro - Cash Values'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 3).Value = 0
@@ -708,7 +706,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 4).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 4).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Muebles y Enseres'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 4).Value = 0
@@ -718,7 +716,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 5).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 5).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Vehículos de Motor'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 5).Value = 0
@@ -728,7 +726,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 6).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 6).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Joyas'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 6).Value = 0
@@ -738,7 +736,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 7).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 7).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Opciones de Acciones'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 7).Value = 0
@@ -748,7 +746,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgActivos.Item(1, 8).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgActivos.Item(1, 8).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Otros Activos'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
             frm.Activate()
             frm.dgActivos.Item(1, 8).Value = 0
@@ -758,7 +756,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 0).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgPasivos.Item(1, 0).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Gastos Acumulados por Pagar'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 0).Value = 0
@@ -768,7 +766,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 1).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgPasivos.Item(1, 1).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Contribuciones por Pagar'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 1).Value = 0
@@ -778,7 +776,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 2).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgPasivos.Item(1, 2).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Tarjetas de Crédito'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 2).Value = 0
@@ -788,7 +786,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 3).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgPasivos.Item(1, 3).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Pensión Alimentaria'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 3).Value = 0
@@ -798,7 +796,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 4).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgPasivos.Item(1, 4).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Líneas de Crédito'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 4).Value = 0
@@ -808,7 +806,7 @@ Public Class frmMain
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(CStr(frm.dgPasivos.Item(1, 5).FormattedValue), intX) = False Then
+        If Int32.TryParse(frm.dgPasivos.Item(1, 5).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Otras Deudas'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
             frm.Activate()
             frm.dgPasivos.Item(1, 5).Value = 0
@@ -1123,19 +1121,18 @@ Public Class frmMain
     ''' the previous path is kept.
     ''' </summary>
     Private Sub SalvarComo()
-        Dim stempp(9) As String
         Try
             Using sr As New IO.StreamReader("c:\ObviZo\EFP\info.txt")
-                stempp(0) = sr.ReadLine
-                stempp(1) = sr.ReadLine
-                stempp(2) = sr.ReadLine
-                stempp(3) = sr.ReadLine
-                stempp(4) = sr.ReadLine
-                stempp(5) = sr.ReadLine
-                stempp(6) = sr.ReadLine
-                stempp(7) = sr.ReadLine
-                stempp(8) = sr.ReadLine
-                stempp(9) = sr.ReadLine
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
+                sr.ReadLine()
                 diaSave.InitialDirectory = sr.ReadLine()
                 sr.Close()
             End Using
@@ -1368,19 +1365,18 @@ Public Class frmMain
             If strDocument <> "" Then
                 Salvar(strDocument)
             Else
-                Dim stempp(9) As String
                 Try
                     Using sr As New IO.StreamReader("c:\ObviZo\EFP\info.txt")
-                        stempp(0) = sr.ReadLine
-                        stempp(1) = sr.ReadLine
-                        stempp(2) = sr.ReadLine
-                        stempp(3) = sr.ReadLine
-                        stempp(4) = sr.ReadLine
-                        stempp(5) = sr.ReadLine
-                        stempp(6) = sr.ReadLine
-                        stempp(7) = sr.ReadLine
-                        stempp(8) = sr.ReadLine
-                        stempp(9) = sr.ReadLine
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
+                        sr.ReadLine()
                         diaSave.InitialDirectory = sr.ReadLine()
                         sr.Close()
                     End Using
@@ -1414,9 +1410,9 @@ Public Class frmMain
         Dim intRes As Integer
         If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")
-            If intRes = 2 Then
+            If intRes = MsgBoxResult.Cancel Then
                 Exit Sub
-            ElseIf intRes = 6 Then
+            ElseIf intRes = MsgBoxResult.Yes Then
                 blnDispose = True
                 MenuSalvar()
                 If blnDispose = False Then Exit Sub

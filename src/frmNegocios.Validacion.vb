@@ -357,14 +357,11 @@ Partial Public Class frmNegocios
     End Sub
 
     Private Sub lvNegocios_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvNegocios.Click
-        Dim intIndice As Integer
-
         ' The focused item's position is kept for cmdDelete and cmdEdit, since those buttons do
         ' not read the list view's selection themselves.
-        intIndice = sender.focuseditem.index
-        intIndiceLocal = intIndice
+        intIndiceLocal = sender.focuseditem.index
 
-        If intIndice >= 0 Then
+        If intIndiceLocal >= 0 Then
             cmdDelete.Enabled = True
             cmdEdit.Enabled = True
         End If
