@@ -101,12 +101,12 @@ Partial Public Class frmMain
         Dim strSaludo As String
         If strIdioma = "Spanish" Then
             Spanish(genero01, genero02, genero03)
-            strSaludo = Trim(frm.saludo_sel.Text)
+            strSaludo = Trim(frmInfo.saludo_sel.Text)
         Else
             English(genero01)
             strSaludo = genero01
         End If
-        Dim strCliente As String = strSaludo & " " & Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text)
+        Dim strCliente As String = strSaludo & " " & Trim(frmInfo.nombre_txt.Text) & " " & Trim(frmInfo.apellido.Text)
         Dim strClienteDe As String = Idioma(strIdioma, "de" & genero01 & " ", "of ") & strCliente
         Dim strFecha As String = Fecha(1, strIdioma)
         Dim intX As Integer
@@ -125,9 +125,9 @@ Partial Public Class frmMain
 
         Dim strNotaCapital As String = ""
         Dim dblImpuestos As Double = 0
-        If frm2.lvActivosCapital.Items.Count > 0 Then
+        If frmCapital.lvActivosCapital.Items.Count > 0 Then
             Dim strTexto As String = Idioma(strIdioma, "Los activos de capital se presentan a su valor en el mercado estimado:", "Capital assets are presented at their estimated fair market value:")
-            For Each lvi As ListViewItem In frm2.lvActivosCapital.Items
+            For Each lvi As ListViewItem In frmCapital.lvActivosCapital.Items
                 strTexto &= vbCrLf & Trim(Nombre(lvi.Text, strIdioma) & " " & Trim(lvi.SubItems(4).Text)) & " - " & Idioma(strIdioma, "base ", "basis ") & Cantidad(Val(lvi.SubItems(1).Text)) &
                     Idioma(strIdioma, ", valor en el mercado ", ", fair market value ") & Cantidad(Val(lvi.SubItems(2).Text)) & Idioma(strIdioma, ", tasa ", ", rate ") & Val(lvi.SubItems(3).Text) & "%"
                 dblImpuestos += (Val(lvi.SubItems(2).Text) - Val(lvi.SubItems(1).Text)) * Val(lvi.SubItems(3).Text) / 100
@@ -135,20 +135,20 @@ Partial Public Class frmMain
             strNotaCapital = AgregarNota(Idioma(strIdioma, "Activos de capital", "Capital assets"), strTexto)
         End If
 
-        If Val(frm.dgActivos.Item(1, 7).Value) <> 0 Then
+        If Val(frmInfo.dgActivos.Item(1, 7).Value) <> 0 Then
             AgregarNota(Idioma(strIdioma, "Opciones de acciones", "Stock options"),
-                        Idioma(strIdioma, "Opciones para adquirir " & frm.nupCantidad.Value & " acciones de " & Trim(frm.txtNombreOA.Text) & " a " & Format(frm.nupPrecio.Value, "$#,##0.00") & " por acción, que vencen el " & Fecha(3, strIdioma) & ".",
-                               "Options to acquire " & frm.nupCantidad.Value & " shares of " & Trim(frm.txtNombreOA.Text) & " at " & Format(frm.nupPrecio.Value, "$#,##0.00") & " per share, expiring " & Fecha(3, strIdioma) & "."))
+                        Idioma(strIdioma, "Opciones para adquirir " & frmInfo.nupCantidad.Value & " acciones de " & Trim(frmInfo.txtNombreOA.Text) & " a " & Format(frmInfo.nupPrecio.Value, "$#,##0.00") & " por acción, que vencen el " & Fecha(3, strIdioma) & ".",
+                               "Options to acquire " & frmInfo.nupCantidad.Value & " shares of " & Trim(frmInfo.txtNombreOA.Text) & " at " & Format(frmInfo.nupPrecio.Value, "$#,##0.00") & " per share, expiring " & Fecha(3, strIdioma) & "."))
         End If
 
         Dim strNotaNegocios As String = ""
-        If frm4.lvNegocios.Items.Count > 0 Then
+        If frmNegocio.lvNegocios.Items.Count > 0 Then
             Dim strTexto As String = Idioma(strIdioma, "Intereses en negocios, presentados a sus activos menos sus pasivos:", "Business interests, presented at their assets less their liabilities:")
-            For intX = 0 To frm4.lvNegocios.Items.Count - 1
-                With frm4.lvNegocios.Items(intX)
+            For intX = 0 To frmNegocio.lvNegocios.Items.Count - 1
+                With frmNegocio.lvNegocios.Items(intX)
                     strTexto &= vbCrLf & Nombre(.Text, strIdioma) & ": " & .SubItems(1).Text & ", " & .SubItems(2).Text & ", " & .SubItems(3).Text
                 End With
-                For Each objAño In {New With {.Tab = frm4.TabCorriente, .Lista = frm4.lvNegocios}, New With {.Tab = frm4.TabAnt, .Lista = frm4.lvNegocioAnt}, New With {.Tab = frm4.TabAntAnt, .Lista = frm4.lvNegocioAntAnt}}
+                For Each objAño In {New With {.Tab = frmNegocio.TabCorriente, .Lista = frmNegocio.lvNegocios}, New With {.Tab = frmNegocio.TabAnt, .Lista = frmNegocio.lvNegocioAnt}, New With {.Tab = frmNegocio.TabAntAnt, .Lista = frmNegocio.lvNegocioAntAnt}}
                     With objAño.Lista.Items(intX)
                         strTexto &= vbCrLf & "  " & objAño.Tab.Text & ": " & Idioma(strIdioma, "ventas netas ", "net sales ") & Cantidad(Val(.SubItems(6).Text)) &
                             Idioma(strIdioma, ", costo de ventas ", ", cost of sales ") & Cantidad(Val(.SubItems(8).Text)) &
@@ -161,9 +161,9 @@ Partial Public Class frmMain
         End If
 
         Dim strNotaDeudas As String = ""
-        If frm3.lvDeudas.Items.Count > 0 Then
+        If frmDeudas.lvDeudas.Items.Count > 0 Then
             Dim strTexto As String = Idioma(strIdioma, "Deudas a largo plazo:", "Long-term debts:")
-            For Each lvi As ListViewItem In frm3.lvDeudas.Items
+            For Each lvi As ListViewItem In frmDeudas.lvDeudas.Items
                 strTexto &= vbCrLf & Nombre(lvi.Text, strIdioma) & Idioma(strIdioma, " - pago mensual ", " - monthly payment ") & Cantidad(Val(lvi.SubItems(1).Text)) &
                     Idioma(strIdioma, ", vence en ", ", matures in ") & lvi.SubItems(2).Text & Idioma(strIdioma, ", balance ", ", balance ") & Cantidad(Val(lvi.SubItems(3).Text)) &
                     Idioma(strIdioma, ", interés ", ", interest ") & Val(lvi.SubItems(4).Text) & "%"
@@ -171,9 +171,9 @@ Partial Public Class frmMain
             strNotaDeudas = AgregarNota(Idioma(strIdioma, "Deudas a largo plazo", "Long-term debts"), strTexto)
         End If
 
-        If frm5.lvIngresos.Items.Count > 0 Then
+        If frmIngreso.lvIngresos.Items.Count > 0 Then
             Dim strTexto As String = Idioma(strIdioma, "Ingresos mensuales:", "Monthly incomes:")
-            For Each lvi As ListViewItem In frm5.lvIngresos.Items
+            For Each lvi As ListViewItem In frmIngreso.lvIngresos.Items
                 strTexto &= vbCrLf & Nombre(lvi.Text, strIdioma) & If(Trim(lvi.SubItems(5).Text) <> "", " (" & Trim(lvi.SubItems(5).Text) & ")", "") & " - " &
                     Nombre(lvi.SubItems(1).Text, strIdioma) & ": " & Cantidad(Val(lvi.SubItems(2).Text)) &
                     If(Trim(lvi.SubItems(3).Text) <> "", ", " & Trim(lvi.SubItems(3).Text) & ", " & Trim(lvi.SubItems(4).Text), "")
@@ -194,18 +194,18 @@ Partial Public Class frmMain
         Dim dblActivos As Double = 0
         Dim dblPasivos As Double = 0
         For intX = 0 To 8
-            dblValor = Val(frm.dgActivos.Item(1, intX).Value)
+            dblValor = Val(frmInfo.dgActivos.Item(1, intX).Value)
             If dblValor <> 0 Then
-                lstActivos.Add(New Book With {.Label = Nombre(CStr(frm.dgActivos.Item(0, intX).Value), strIdioma), .Valor = Cantidad(dblValor), .Nota = ""})
+                lstActivos.Add(New Book With {.Label = Nombre(CStr(frmInfo.dgActivos.Item(0, intX).Value), strIdioma), .Valor = Cantidad(dblValor), .Nota = ""})
                 dblActivos += dblValor
             End If
         Next
-        For Each lvi As ListViewItem In frm2.lvActivosCapital.Items
+        For Each lvi As ListViewItem In frmCapital.lvActivosCapital.Items
             dblValor = Val(lvi.SubItems(2).Text)
             lstActivos.Add(New Book With {.Label = Trim(Nombre(lvi.Text, strIdioma) & " " & Trim(lvi.SubItems(4).Text)), .Valor = Cantidad(dblValor), .Nota = strNotaCapital})
             dblActivos += dblValor
         Next
-        For Each lvi As ListViewItem In frm4.lvNegocios.Items
+        For Each lvi As ListViewItem In frmNegocio.lvNegocios.Items
             dblValor = -Val(lvi.SubItems(4).Text) - Val(lvi.SubItems(5).Text)
             For intX = 9 To 22
                 dblValor += Val(lvi.SubItems(intX).Text)
@@ -214,13 +214,13 @@ Partial Public Class frmMain
             dblActivos += dblValor
         Next
         For intX = 0 To 5
-            dblValor = Val(frm.dgPasivos.Item(1, intX).Value)
+            dblValor = Val(frmInfo.dgPasivos.Item(1, intX).Value)
             If dblValor <> 0 Then
-                lstPasivos.Add(New Book With {.Label = Nombre(CStr(frm.dgPasivos.Item(0, intX).Value), strIdioma), .Valor = Cantidad(dblValor), .Nota = ""})
+                lstPasivos.Add(New Book With {.Label = Nombre(CStr(frmInfo.dgPasivos.Item(0, intX).Value), strIdioma), .Valor = Cantidad(dblValor), .Nota = ""})
                 dblPasivos += dblValor
             End If
         Next
-        For Each lvi As ListViewItem In frm3.lvDeudas.Items
+        For Each lvi As ListViewItem In frmDeudas.lvDeudas.Items
             dblValor = Val(lvi.SubItems(3).Text)
             lstPasivos.Add(New Book With {.Label = Nombre(lvi.Text, strIdioma), .Valor = Cantidad(dblValor), .Nota = strNotaDeudas})
             dblPasivos += dblValor
@@ -247,7 +247,7 @@ Partial Public Class frmMain
                                        "The accompanying statement of financial condition " & strClienteDe & " as of " & strFecha & " and the related notes were prepared from information provided by " & strCliente & ". We have not audited or reviewed them and, accordingly, do not express an opinion or any other form of assurance on them.")
         End Select
 
-        Dim strDocumento As String = strTitulo & vbCrLf & vbCrLf & strCliente & vbCrLf & Trim(frm.pueblo.Text) & vbCrLf & vbCrLf &
+        Dim strDocumento As String = strTitulo & vbCrLf & vbCrLf & strCliente & vbCrLf & Trim(frmInfo.pueblo.Text) & vbCrLf & vbCrLf &
             Idioma(strIdioma, "Estimad" & genero03 & " " & strCliente & ":", "Dear " & strCliente & ":") & vbCrLf & vbCrLf & strInforme & vbCrLf & vbCrLf &
             strInfo(0) & vbCrLf & Idioma(strIdioma, "Licencia Núm. ", "License No. ") & strInfo(8) & vbCrLf & Fecha(2, strIdioma) & vbCrLf & vbCrLf & vbCrLf &
             strCliente & vbCrLf & Idioma(strIdioma, "Estado de Situación Financiera", "Statement of Financial Condition") & vbCrLf & strFecha & vbCrLf & vbCrLf &
@@ -284,7 +284,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' The engagement letter, in English, for a compilation ("C") or a review ("R"), with the
-    ''' fee and the extra services item of frm8.
+    ''' fee and the extra services item of frmCarta.
     ''' </summary>
     Private Sub EngagementLetterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim blnValid As Boolean = True
@@ -293,17 +293,17 @@ Partial Public Class frmMain
         If Not blnValid Then
             Exit Sub
         End If
-        frm8.ShowDialog()
+        frmCarta.ShowDialog()
 
         Dim strInfo() As String = InfoCompañia()
         Dim genero01 As String = ""
         English(genero01)
-        Dim strCliente As String = genero01 & " " & Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text)
+        Dim strCliente As String = genero01 & " " & Trim(frmInfo.nombre_txt.Text) & " " & Trim(frmInfo.apellido.Text)
         Dim strTrabajo As String = "compile"
         If strTipoEstado = "R" Then
             strTrabajo = "review"
         End If
-        Documento(Fecha(2, "English") & vbCrLf & vbCrLf & strCliente & vbCrLf & Trim(frm.pueblo.Text) & vbCrLf & vbCrLf &
+        Documento(Fecha(2, "English") & vbCrLf & vbCrLf & strCliente & vbCrLf & Trim(frmInfo.pueblo.Text) & vbCrLf & vbCrLf &
             "Dear " & strCliente & ":" & vbCrLf & vbCrLf &
             "This letter confirms our understanding of the terms and objectives of our engagement and the nature and limitations of the services we will provide." & vbCrLf & vbCrLf &
             "We will provide the following services:" & vbCrLf & vbCrLf &
@@ -316,7 +316,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The invoice for the statement, with the fee of frm9.
+    ''' The invoice for the statement, with the fee of frmHonorarios.
     ''' </summary>
     Private Sub Factura(ByVal strIdioma As String)
         Dim blnValid As Boolean = True
@@ -325,10 +325,10 @@ Partial Public Class frmMain
         If Not blnValid Then
             Exit Sub
         End If
-        frm9.ShowDialog()
+        frmHonorarios.ShowDialog()
 
         Dim strInfo() As String = InfoCompañia()
-        Dim strSaludo As String = Trim(frm.saludo_sel.Text)
+        Dim strSaludo As String = Trim(frmInfo.saludo_sel.Text)
         If strIdioma <> "Spanish" Then
             English(strSaludo)
         End If
@@ -345,23 +345,23 @@ Partial Public Class frmMain
         Documento(strInfo(0) & vbCrLf & strInfo(1) & vbCrLf & strInfo(2) & vbCrLf & strInfo(3) & ", " & strInfo(4) & " " & strInfo(5) & vbCrLf &
             Idioma(strIdioma, "Tel. ", "Phone ") & strInfo(6) & vbCrLf & vbCrLf &
             Idioma(strIdioma, "FACTURA", "INVOICE") & vbCrLf & Idioma(strIdioma, "Fecha: ", "Date: ") & Fecha(2, strIdioma) & vbCrLf & vbCrLf &
-            Idioma(strIdioma, "Cliente: ", "Client: ") & strSaludo & " " & Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text) & vbCrLf & Trim(frm.pueblo.Text) & vbCrLf & vbCrLf &
+            Idioma(strIdioma, "Cliente: ", "Client: ") & strSaludo & " " & Trim(frmInfo.nombre_txt.Text) & " " & Trim(frmInfo.apellido.Text) & vbCrLf & Trim(frmInfo.pueblo.Text) & vbCrLf & vbCrLf &
             Idioma(strIdioma, "Servicio", "Service").PadRight(90) & Idioma(strIdioma, "Cantidad", "Amount").PadLeft(15) & vbCrLf &
             strServicio.PadRight(90) & Format(decFeesFactura, "$#,##0.00").PadLeft(15) & vbCrLf & vbCrLf &
             "Total".PadRight(90) & Format(decFeesFactura, "$#,##0.00").PadLeft(15) & vbCrLf)
     End Sub
 
     ''' <summary>
-    ''' The income and expense detail of the businesses checked in frm10, the three years side by
-    ''' side. Nothing is made when no business is checked.
+    ''' The income and expense detail of the businesses checked in frmDetalle, the three years side
+    ''' by side. Nothing is made when no business is checked.
     ''' </summary>
     Private Sub IGN(ByVal strIdioma As String)
-        frm10.lvIGN.Items.Clear()
-        For Each lvi As ListViewItem In frm4.lvNegocios.Items
-            frm10.lvIGN.Items.Add(lvi.SubItems(1).Text).SubItems.Add(lvi.SubItems(2).Text)
+        frmDetalle.lvIGN.Items.Clear()
+        For Each lvi As ListViewItem In frmNegocio.lvNegocios.Items
+            frmDetalle.lvIGN.Items.Add(lvi.SubItems(1).Text).SubItems.Add(lvi.SubItems(2).Text)
         Next
         intIGN = 0
-        frm10.ShowDialog()
+        frmDetalle.ShowDialog()
         If intIGN = 0 Then
             Exit Sub
         End If
@@ -380,16 +380,16 @@ Partial Public Class frmMain
                 strEspañol(intX) = CStr(frmG.dgGastos.Item(0, intX).Value)
             Next
         End Using
-        Dim lstAños() As ListView = {frm4.lvNegocios, frm4.lvNegocioAnt, frm4.lvNegocioAntAnt}
+        Dim lstAños() As ListView = {frmNegocio.lvNegocios, frmNegocio.lvNegocioAnt, frmNegocio.lvNegocioAntAnt}
         Dim Fila = Function(strEtiqueta As String, dblValores() As Double) strEtiqueta.PadRight(50) & String.Join("", dblValores.Select(Function(d) Cantidad(d).PadLeft(15))) & vbCrLf
         Dim strDocumento As String = Idioma(strIdioma, "Detalle de Ingresos y Gastos del Negocio", "Business Income and Expense Detail") & vbCrLf &
-            Trim(frm.nombre_txt.Text) & " " & Trim(frm.apellido.Text) & vbCrLf
+            Trim(frmInfo.nombre_txt.Text) & " " & Trim(frmInfo.apellido.Text) & vbCrLf
         For Each intIndice As Integer In intIGNIndex
             Dim lstItems() As ListViewItem = lstAños.Select(Function(lv) lv.Items(intIndice)).ToArray()
             Dim Columna = Function(intColumna As Integer) lstItems.Select(Function(lvi) Val(lvi.SubItems(intColumna).Text)).ToArray()
             With lstItems(0)
                 strDocumento &= vbCrLf & .SubItems(1).Text & vbCrLf & .SubItems(2).Text & vbCrLf & .SubItems(3).Text & vbCrLf & vbCrLf &
-                    "".PadRight(50) & frm4.TabCorriente.Text.PadLeft(15) & frm4.TabAnt.Text.PadLeft(15) & frm4.TabAntAnt.Text.PadLeft(15) & vbCrLf
+                    "".PadRight(50) & frmNegocio.TabCorriente.Text.PadLeft(15) & frmNegocio.TabAnt.Text.PadLeft(15) & frmNegocio.TabAntAnt.Text.PadLeft(15) & vbCrLf
             End With
             strDocumento &= Fila(Idioma(strIdioma, "Ventas netas", "Net sales"), Columna(6)) & Fila(Idioma(strIdioma, "Costo de ventas", "Cost of sales"), Columna(8)) &
                 Fila(Idioma(strIdioma, "Ganancia bruta", "Gross profit"), lstItems.Select(Function(lvi) Val(lvi.SubItems(6).Text) - Val(lvi.SubItems(8).Text)).ToArray()) &

@@ -3,18 +3,19 @@ Imports Microsoft.Win32
 Public Class frmMain
     ''' <summary>
     ''' Every child form is created once with this form and reused. A form closed after ShowDialog
-    ''' is hidden, not disposed, so frm6 and frm7 keep their values between openings.
+    ''' is hidden, not disposed, so frmCompañia and frmDirectorio keep their values between
+    ''' openings.
     ''' </summary>
-    Dim frm As New frmInfoPersonal
-    Dim frm2 As New frmActivosCapital
-    Dim frm3 As New frmDeudasLargoPlazo
-    Dim frm4 As New frmNegocios
-    Dim frm5 As New frmIngresos
-    Dim frm6 As New frmCompanyInfo
-    Dim frm7 As New frmDataPath
-    Dim frm8 As New frmEngage
-    Dim frm9 As New frmFactura
-    Dim frm10 As New frmIGN
+    Dim frmInfo As New frmInfoPersonal
+    Dim frmCapital As New frmActivosCapital
+    Dim frmDeudas As New frmDeudasLargoPlazo
+    Dim frmNegocio As New frmNegocios
+    Dim frmIngreso As New frmIngresos
+    Dim frmCompañia As New frmCompanyInfo
+    Dim frmDirectorio As New frmDataPath
+    Dim frmCarta As New frmEngage
+    Dim frmHonorarios As New frmFactura
+    Dim frmDetalle As New frmIGN
     ''' <summary>
     ''' This holds the path of the current data file. It is empty until a file is opened or saved,
     ''' and Save writes to it without asking.
@@ -37,7 +38,7 @@ Public Class frmMain
     ''' Each side button brings its overlapping child form to the front by activating it.
     ''' </summary>
     Private Sub cmdInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInfo.Click
-        frm.Activate()
+        frmInfo.Activate()
     End Sub
 
     ''' <summary>
@@ -60,7 +61,7 @@ Public Class frmMain
         Dim intRes As Integer
         ' The save prompt appears only when at least one of these four personal fields has text.
         ' Data in the other forms alone does not trigger it.
-        If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
+        If Trim(frmInfo.saludo_sel.Text) <> "" Or Trim(frmInfo.nombre_txt.Text) <> "" Or Trim(frmInfo.apellido.Text) <> "" Or Trim(frmInfo.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")
             ' Cancel keeps the window open, and No closes it without saving.
             If intRes = MsgBoxResult.Cancel Then
@@ -91,54 +92,54 @@ Public Class frmMain
 
     ''' <summary>
     ''' All five children are placed at the same point to the right of the button panel, so they
-    ''' overlap. frm is shown last so that it is the active child at startup.
+    ''' overlap. frmInfo is shown last so that it is the active child at startup.
     ''' </summary>
     Private Sub Inicial()
-        frm2.MdiParent = Me
-        frm2.Location = New Point(180, 61)
-        frm2.Show()
-        frm3.MdiParent = Me
-        frm3.Location = New Point(180, 61)
-        frm3.Show()
-        frm4.MdiParent = Me
-        frm4.Location = New Point(180, 61)
-        frm4.Show()
-        frm5.MdiParent = Me
-        frm5.Location = New Point(180, 61)
-        frm5.Show()
-        frm.MdiParent = Me
-        frm.Location = New Point(180, 61)
-        frm.Show()
+        frmCapital.MdiParent = Me
+        frmCapital.Location = New Point(180, 61)
+        frmCapital.Show()
+        frmDeudas.MdiParent = Me
+        frmDeudas.Location = New Point(180, 61)
+        frmDeudas.Show()
+        frmNegocio.MdiParent = Me
+        frmNegocio.Location = New Point(180, 61)
+        frmNegocio.Show()
+        frmIngreso.MdiParent = Me
+        frmIngreso.Location = New Point(180, 61)
+        frmIngreso.Show()
+        frmInfo.MdiParent = Me
+        frmInfo.Location = New Point(180, 61)
+        frmInfo.Show()
     End Sub
 
     Private Sub cmdCapital_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCapital.Click
-        frm2.Activate()
+        frmCapital.Activate()
     End Sub
 
     Private Sub cmdDeudas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeudas.Click
-        frm3.Activate()
+        frmDeudas.Activate()
     End Sub
 
     Private Sub cmdNegocios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNegocios.Click
-        frm4.Activate()
+        frmNegocio.Activate()
     End Sub
 
     Private Sub cmdIngresos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIngresos.Click
-        frm5.Activate()
+        frmIngreso.Activate()
     End Sub
 
     Private Sub InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformaciónDeLaCompañíaCompanyInfoToolStripMenuItem.Click
-        frm6.ShowDialog()
+        frmCompañia.ShowDialog()
     End Sub
 
     Private Sub DataPathToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataPathToolStripMenuItem.Click
-        frm7.ShowDialog()
+        frmDirectorio.ShowDialog()
     End Sub
 
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim intRes As Integer
-        If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
+        If Trim(frmInfo.saludo_sel.Text) <> "" Or Trim(frmInfo.nombre_txt.Text) <> "" Or Trim(frmInfo.apellido.Text) <> "" Or Trim(frmInfo.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")
             ' A Cancel answer aborts the open. A Yes answer saves first, and a save that fails
             ' validation or is cancelled aborts it too.
@@ -203,85 +204,85 @@ Public Class frmMain
                         ' the separator. Example: for "Sr.&@&Juan" the separator is at 4, the
                         ' field is "Sr.", and the rest starts at 7 with "Juan". If the separator
                         ' is missing, InStr returns 0 and Mid gets length -1, which throws.
-                        frm.saludo_sel.Text = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.saludo_sel.Text = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.nombre_txt.Text = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.nombre_txt.Text = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.apellido.Text = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.apellido.Text = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.pueblo.Text = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.pueblo.Text = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         ' The last field has no separator after it. CDate parses it in the current
                         ' culture, the same culture that produced dtFecha.Text when the file was
                         ' saved.
-                        frm.dtFecha.Value = CDate(strTemp)
+                        frmInfo.dtFecha.Value = CDate(strTemp)
 
                         strTemp = sr.ReadLine()
                         intLoc = InStr(strTemp, "&@&")
                         ' These nine values must be in the same order as the asset line in Salvar.
                         ' Rows 0 to 8 must exist: BorrarApp cleared the grid and then called
-                        ' frm.CargarGrids.
-                        frm.dgActivos.Rows(0).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        ' frmInfo.CargarGrids.
+                        frmInfo.dgActivos.Rows(0).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgActivos.Rows(1).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgActivos.Rows(1).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgActivos.Rows(2).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgActivos.Rows(2).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgActivos.Rows(3).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgActivos.Rows(3).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgActivos.Rows(4).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgActivos.Rows(4).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgActivos.Rows(5).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgActivos.Rows(5).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgActivos.Rows(6).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgActivos.Rows(6).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgActivos.Rows(7).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgActivos.Rows(7).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
-                        frm.dgActivos.Rows(8).Cells(1).Value = strTemp
+                        frmInfo.dgActivos.Rows(8).Cells(1).Value = strTemp
 
                         strTemp = sr.ReadLine()
                         intLoc = InStr(strTemp, "&@&")
                         ' There are six liability values, rows 0 to 5, in the same order as the
                         ' liabilities line in Salvar.
-                        frm.dgPasivos.Rows(0).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgPasivos.Rows(0).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgPasivos.Rows(1).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgPasivos.Rows(1).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgPasivos.Rows(2).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgPasivos.Rows(2).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgPasivos.Rows(3).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgPasivos.Rows(3).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.dgPasivos.Rows(4).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.dgPasivos.Rows(4).Cells(1).Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
-                        frm.dgPasivos.Rows(5).Cells(1).Value = strTemp
+                        frmInfo.dgPasivos.Rows(5).Cells(1).Value = strTemp
 
                         strTemp = sr.ReadLine()
                         intLoc = InStr(strTemp, "&@&")
                         ' Quantity and price come from text written with Str, and the option name
                         ' and expiry date follow.
-                        frm.nupCantidad.Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.nupCantidad.Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.nupPrecio.Value = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.nupPrecio.Value = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
                         intLoc = InStr(strTemp, "&@&")
-                        frm.txtNombreOA.Text = Mid(strTemp, 1, intLoc - 1)
+                        frmInfo.txtNombreOA.Text = Mid(strTemp, 1, intLoc - 1)
                         strTemp = Mid(strTemp, intLoc + 3)
-                        frm.dtExp.Value = CDate(strTemp)
+                        frmInfo.dtExp.Value = CDate(strTemp)
 
                         strTemp = sr.ReadLine()
                         ' The body is a series of records. Each is a marker line followed by its
@@ -293,67 +294,67 @@ Public Class frmMain
                                 strTemp = sr.ReadLine()
                                 ' The count taken before Add is the index of the item about to be
                                 ' added. Subitems are then attached through that index.
-                                intX2 = frm2.lvActivosCapital.Items.Count
+                                intX2 = frmCapital.lvActivosCapital.Items.Count
                                 intLoc = InStr(strTemp, "&@&")
-                                frm2.lvActivosCapital.Items.Add(Mid(strTemp, 1, intLoc - 1))
+                                frmCapital.lvActivosCapital.Items.Add(Mid(strTemp, 1, intLoc - 1))
 
                                 strTemp = Mid(strTemp, intLoc + 3)
                                 intLoc = InStr(strTemp, "&@&")
-                                frm2.lvActivosCapital.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                frmCapital.lvActivosCapital.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
 
                                 strTemp = Mid(strTemp, intLoc + 3)
                                 intLoc = InStr(strTemp, "&@&")
-                                frm2.lvActivosCapital.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                frmCapital.lvActivosCapital.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
 
                                 strTemp = Mid(strTemp, intLoc + 3)
                                 intLoc = InStr(strTemp, "&@&")
-                                frm2.lvActivosCapital.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                frmCapital.lvActivosCapital.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
 
                                 strTemp = Mid(strTemp, intLoc + 3)
-                                frm2.lvActivosCapital.Items(intX2).SubItems.Add(strTemp)
+                                frmCapital.lvActivosCapital.Items(intX2).SubItems.Add(strTemp)
                                 strTemp = sr.ReadLine()
                             ElseIf strTemp = "NG***" Then
                                 Dim intX2 As Integer
                                 strTemp = sr.ReadLine()
-                                intX2 = frm4.lvNegocios.Items.Count
+                                intX2 = frmNegocio.lvNegocios.Items.Count
                                 intLoc = InStr(strTemp, "&@&")
-                                frm4.lvNegocios.Items.Add(Mid(strTemp, 1, intLoc - 1))
+                                frmNegocio.lvNegocios.Items.Add(Mid(strTemp, 1, intLoc - 1))
                                 ' The first field became the item text. These 21 fields fill
                                 ' subitems 1 to 21, and the remainder after the loop is subitem
                                 ' 22, so a business line has 23 fields.
                                 For intX = 0 To 20
                                     strTemp = Mid(strTemp, intLoc + 3)
                                     intLoc = InStr(strTemp, "&@&")
-                                    frm4.lvNegocios.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                    frmNegocio.lvNegocios.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                 Next
 
                                 strTemp = Mid(strTemp, intLoc + 3)
-                                frm4.lvNegocios.Items(intX2).SubItems.Add(strTemp)
+                                frmNegocio.lvNegocios.Items(intX2).SubItems.Add(strTemp)
 
                                 strTemp = sr.ReadLine()
                                 ' A DNG*** right after the first data line marks a record that
                                 ' holds only the current-year line. Both prior-year lists get
                                 ' copies of the first six columns, then zeros.
                                 If strTemp = "DNG***" Then
-                                    frm4.lvNegocioAnt.Items.Add(frm4.lvNegocios.Items(intX2).SubItems(0).Text)
-                                    frm4.lvNegocioAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(1).Text)
-                                    frm4.lvNegocioAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(2).Text)
-                                    frm4.lvNegocioAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(3).Text)
-                                    frm4.lvNegocioAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(4).Text)
-                                    frm4.lvNegocioAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(5).Text)
+                                    frmNegocio.lvNegocioAnt.Items.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(0).Text)
+                                    frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(1).Text)
+                                    frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(2).Text)
+                                    frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(3).Text)
+                                    frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(4).Text)
+                                    frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(5).Text)
 
-                                    frm4.lvNegocioAntAnt.Items.Add(frm4.lvNegocios.Items(intX2).SubItems(0).Text)
-                                    frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(1).Text)
-                                    frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(2).Text)
-                                    frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(3).Text)
-                                    frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(4).Text)
-                                    frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(frm4.lvNegocios.Items(intX2).SubItems(5).Text)
+                                    frmNegocio.lvNegocioAntAnt.Items.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(0).Text)
+                                    frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(1).Text)
+                                    frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(2).Text)
+                                    frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(3).Text)
+                                    frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(4).Text)
+                                    frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(frmNegocio.lvNegocios.Items(intX2).SubItems(5).Text)
 
                                     ' These 17 zeros fill columns 6 to 22, so both prior-year
                                     ' items reach the same 23 columns as the current-year item.
                                     For intX = 0 To 16
-                                        frm4.lvNegocioAnt.Items(intX2).SubItems.Add(0)
-                                        frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(0)
+                                        frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(0)
+                                        frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(0)
                                     Next
 
                                     ' In this layout the detail line fills only lvNegocios. The
@@ -361,9 +362,9 @@ Public Class frmMain
                                     strTemp = sr.ReadLine()
 
                                     intLoc = InStr(strTemp, "&@&")
-                                    frm4.lvNegocios.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
-                                    frm4.lvNegocioAnt.Items(intX2).SubItems.Add(0)
-                                    frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(0)
+                                    frmNegocio.lvNegocios.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                    frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(0)
+                                    frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(0)
 
                                     ' Together with the field added above (column 23), these 38
                                     ' fields fill columns 24 to 61, and the remainder is column
@@ -371,11 +372,11 @@ Public Class frmMain
                                     For intX = 0 To 37
                                         strTemp = Mid(strTemp, intLoc + 3)
                                         intLoc = InStr(strTemp, "&@&")
-                                        frm4.lvNegocios.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                        frmNegocio.lvNegocios.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                     Next
 
                                     strTemp = Mid(strTemp, intLoc + 3)
-                                    frm4.lvNegocios.Items(intX2).SubItems.Add(strTemp)
+                                    frmNegocio.lvNegocios.Items(intX2).SubItems.Add(strTemp)
 
                                     ' This reads the next record marker, which the loop tests at
                                     ' the top.
@@ -384,53 +385,53 @@ Public Class frmMain
                                     ' year's from 63 to 65; then six blank and zero pairs fill
                                     ' columns 66 to 77 of all three, as Salvar reads them.
                                     For intX = 0 To 41
-                                        frm4.lvNegocioAnt.Items(intX2).SubItems.Add("0")
-                                        frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add("0")
-                                        If intX > 38 Then frm4.lvNegocios.Items(intX2).SubItems.Add("0")
+                                        frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add("0")
+                                        frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add("0")
+                                        If intX > 38 Then frmNegocio.lvNegocios.Items(intX2).SubItems.Add("0")
                                     Next
 
                                     For intX = 0 To 5
-                                        frm4.lvNegocioAnt.Items(intX2).SubItems.Add(" ")
-                                        frm4.lvNegocioAnt.Items(intX2).SubItems.Add("0")
+                                        frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add(" ")
+                                        frmNegocio.lvNegocioAnt.Items(intX2).SubItems.Add("0")
 
-                                        frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add(" ")
-                                        frm4.lvNegocioAntAnt.Items(intX2).SubItems.Add("0")
-                                        frm4.lvNegocios.Items(intX2).SubItems.Add(" ")
-                                        frm4.lvNegocios.Items(intX2).SubItems.Add("0")
+                                        frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add(" ")
+                                        frmNegocio.lvNegocioAntAnt.Items(intX2).SubItems.Add("0")
+                                        frmNegocio.lvNegocios.Items(intX2).SubItems.Add(" ")
+                                        frmNegocio.lvNegocios.Items(intX2).SubItems.Add("0")
                                     Next
                                 Else
                                     ' Normal layout: strTemp is the prior-year line, and the line
                                     ' after it is the year before. Each line has the same 23
                                     ' fields as the current-year line.
                                     Dim intX3 As Integer
-                                    intX3 = frm4.lvNegocioAnt.Items.Count
+                                    intX3 = frmNegocio.lvNegocioAnt.Items.Count
                                     intLoc = InStr(strTemp, "&@&")
-                                    frm4.lvNegocioAnt.Items.Add(Mid(strTemp, 1, intLoc - 1))
+                                    frmNegocio.lvNegocioAnt.Items.Add(Mid(strTemp, 1, intLoc - 1))
 
                                     For intX = 0 To 20
                                         strTemp = Mid(strTemp, intLoc + 3)
                                         intLoc = InStr(strTemp, "&@&")
-                                        frm4.lvNegocioAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                        frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                     Next
                                     strTemp = Mid(strTemp, intLoc + 3)
-                                    frm4.lvNegocioAnt.Items(intX3).SubItems.Add(strTemp)
+                                    frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add(strTemp)
 
                                     strTemp = sr.ReadLine()
                                     ' lvNegocios, lvNegocioAnt and lvNegocioAntAnt hold the same
                                     ' business at the same index, so this count also indexes the
                                     ' lvNegocios item just added. Loading, Salvar and the report
                                     ' checks all depend on the three lists staying aligned.
-                                    intX3 = frm4.lvNegocioAntAnt.Items.Count
+                                    intX3 = frmNegocio.lvNegocioAntAnt.Items.Count
                                     intLoc = InStr(strTemp, "&@&")
-                                    frm4.lvNegocioAntAnt.Items.Add(Mid(strTemp, 1, intLoc - 1))
+                                    frmNegocio.lvNegocioAntAnt.Items.Add(Mid(strTemp, 1, intLoc - 1))
 
                                     For intX = 0 To 20
                                         strTemp = Mid(strTemp, intLoc + 3)
                                         intLoc = InStr(strTemp, "&@&")
-                                        frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                        frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                     Next
                                     strTemp = Mid(strTemp, intLoc + 3)
-                                    frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(strTemp)
+                                    frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add(strTemp)
                                     ' This reads either DNG*** (the detail block follows) or the
                                     ' marker of the next record.
                                     strTemp = sr.ReadLine()
@@ -443,36 +444,36 @@ Public Class frmMain
                                         ' 77 of each of the three lists. This matches what Salvar
                                         ' writes.
                                         If Split(strTemp, "&@&").Length = 55 Then
-                                            frm4.lvNegocios.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                            frmNegocio.lvNegocios.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                             For intX = 0 To 52
                                                 strTemp = Mid(strTemp, intLoc + 3)
                                                 intLoc = InStr(strTemp, "&@&")
-                                                frm4.lvNegocios.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                                frmNegocio.lvNegocios.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                             Next
                                             strTemp = Mid(strTemp, intLoc + 3)
-                                            frm4.lvNegocios.Items(intX3).SubItems.Add(strTemp)
+                                            frmNegocio.lvNegocios.Items(intX3).SubItems.Add(strTemp)
 
                                             strTemp = sr.ReadLine()
                                             intLoc = InStr(strTemp, "&@&")
-                                            frm4.lvNegocioAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                            frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                             For intX = 0 To 52
                                                 strTemp = Mid(strTemp, intLoc + 3)
                                                 intLoc = InStr(strTemp, "&@&")
-                                                frm4.lvNegocioAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                                frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                             Next
                                             strTemp = Mid(strTemp, intLoc + 3)
-                                            frm4.lvNegocioAnt.Items(intX3).SubItems.Add(strTemp)
+                                            frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add(strTemp)
 
                                             strTemp = sr.ReadLine()
                                             intLoc = InStr(strTemp, "&@&")
-                                            frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                            frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                             For intX = 0 To 52
                                                 strTemp = Mid(strTemp, intLoc + 3)
                                                 intLoc = InStr(strTemp, "&@&")
-                                                frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                                frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                             Next
                                             strTemp = Mid(strTemp, intLoc + 3)
-                                            frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(strTemp)
+                                            frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add(strTemp)
                                             strTemp = sr.ReadLine()
                                         Else
                                             ' A detail block whose first line has any other length
@@ -484,17 +485,17 @@ Public Class frmMain
                                                 strTemp = sr.ReadLine()
                                             Loop While InStr(strTemp, "&@&") > 0
                                             For intX = 0 To 42
-                                                frm4.lvNegocios.Items(intX3).SubItems.Add("0")
-                                                frm4.lvNegocioAnt.Items(intX3).SubItems.Add("0")
-                                                frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
+                                                frmNegocio.lvNegocios.Items(intX3).SubItems.Add("0")
+                                                frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add("0")
+                                                frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
                                             Next
                                             For intX = 0 To 5
-                                                frm4.lvNegocios.Items(intX3).SubItems.Add(" ")
-                                                frm4.lvNegocios.Items(intX3).SubItems.Add("0")
-                                                frm4.lvNegocioAnt.Items(intX3).SubItems.Add(" ")
-                                                frm4.lvNegocioAnt.Items(intX3).SubItems.Add("0")
-                                                frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(" ")
-                                                frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
+                                                frmNegocio.lvNegocios.Items(intX3).SubItems.Add(" ")
+                                                frmNegocio.lvNegocios.Items(intX3).SubItems.Add("0")
+                                                frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add(" ")
+                                                frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add("0")
+                                                frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add(" ")
+                                                frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
                                             Next
                                         End If
                                     Else
@@ -503,17 +504,17 @@ Public Class frmMain
                                         ' read. The three lists still get the same 55 padded
                                         ' columns.
                                         For intX = 0 To 42
-                                            frm4.lvNegocios.Items(intX3).SubItems.Add("0")
-                                            frm4.lvNegocioAnt.Items(intX3).SubItems.Add("0")
-                                            frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
+                                            frmNegocio.lvNegocios.Items(intX3).SubItems.Add("0")
+                                            frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add("0")
+                                            frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
                                         Next
                                         For intX = 0 To 5
-                                            frm4.lvNegocios.Items(intX3).SubItems.Add(" ")
-                                            frm4.lvNegocios.Items(intX3).SubItems.Add("0")
-                                            frm4.lvNegocioAnt.Items(intX3).SubItems.Add(" ")
-                                            frm4.lvNegocioAnt.Items(intX3).SubItems.Add("0")
-                                            frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add(" ")
-                                            frm4.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
+                                            frmNegocio.lvNegocios.Items(intX3).SubItems.Add(" ")
+                                            frmNegocio.lvNegocios.Items(intX3).SubItems.Add("0")
+                                            frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add(" ")
+                                            frmNegocio.lvNegocioAnt.Items(intX3).SubItems.Add("0")
+                                            frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add(" ")
+                                            frmNegocio.lvNegocioAntAnt.Items(intX3).SubItems.Add("0")
                                         Next
                                     End If
                                 End If
@@ -522,34 +523,34 @@ Public Class frmMain
                                 ' loop and the remainder.
                                 Dim intX2 As Integer
                                 strTemp = sr.ReadLine()
-                                intX2 = frm3.lvDeudas.Items.Count
+                                intX2 = frmDeudas.lvDeudas.Items.Count
                                 intLoc = InStr(strTemp, "&@&")
-                                frm3.lvDeudas.Items.Add(Mid(strTemp, 1, intLoc - 1))
+                                frmDeudas.lvDeudas.Items.Add(Mid(strTemp, 1, intLoc - 1))
                                 For intX = 0 To 2
                                     strTemp = Mid(strTemp, intLoc + 3)
                                     intLoc = InStr(strTemp, "&@&")
-                                    frm3.lvDeudas.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                    frmDeudas.lvDeudas.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                 Next
 
                                 strTemp = Mid(strTemp, intLoc + 3)
-                                frm3.lvDeudas.Items(intX2).SubItems.Add(strTemp)
+                                frmDeudas.lvDeudas.Items(intX2).SubItems.Add(strTemp)
                                 strTemp = sr.ReadLine()
                             ElseIf strTemp = "ING***" Then
                                 ' An income record has six fields: the item text, four from the
                                 ' loop and the remainder.
                                 Dim intX2 As Integer
                                 strTemp = sr.ReadLine()
-                                intX2 = frm5.lvIngresos.Items.Count
+                                intX2 = frmIngreso.lvIngresos.Items.Count
                                 intLoc = InStr(strTemp, "&@&")
-                                frm5.lvIngresos.Items.Add(Mid(strTemp, 1, intLoc - 1))
+                                frmIngreso.lvIngresos.Items.Add(Mid(strTemp, 1, intLoc - 1))
                                 For intX = 0 To 3
                                     strTemp = Mid(strTemp, intLoc + 3)
                                     intLoc = InStr(strTemp, "&@&")
-                                    frm5.lvIngresos.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
+                                    frmIngreso.lvIngresos.Items(intX2).SubItems.Add(Mid(strTemp, 1, intLoc - 1))
                                 Next
 
                                 strTemp = Mid(strTemp, intLoc + 3)
-                                frm5.lvIngresos.Items(intX2).SubItems.Add(strTemp)
+                                frmIngreso.lvIngresos.Items(intX2).SubItems.Add(strTemp)
                                 strTemp = sr.ReadLine()
                             Else
                                 ' An unrecognised line stops loading without a message. Whatever
@@ -572,44 +573,44 @@ Public Class frmMain
     ''' the engagement text and the personal fields.
     ''' </summary>
     Private Sub BorrarApp()
-        frm2.lvActivosCapital.Items.Clear()
-        frm3.lvDeudas.Items.Clear()
-        frm4.lvNegocios.Items.Clear()
-        frm4.lvNegocioAnt.Items.Clear()
-        frm4.lvNegocioAntAnt.Items.Clear()
-        frm5.lvIngresos.Items.Clear()
+        frmCapital.lvActivosCapital.Items.Clear()
+        frmDeudas.lvDeudas.Items.Clear()
+        frmNegocio.lvNegocios.Items.Clear()
+        frmNegocio.lvNegocioAnt.Items.Clear()
+        frmNegocio.lvNegocioAntAnt.Items.Clear()
+        frmIngreso.lvIngresos.Items.Clear()
 
-        frm2.LimpiarTope()
-        frm3.LimpiarTope()
-        frm4.LimpiarTope()
-        frm5.LimpiarTope()
+        frmCapital.LimpiarTope()
+        frmDeudas.LimpiarTope()
+        frmNegocio.LimpiarTope()
+        frmIngreso.LimpiarTope()
 
         ' The string "0.00" is converted to Decimal 0 for the NumericUpDown.
-        frm8.nudFees.Value = "0.00"
-        frm9.nudFees.Value = "0.00"
+        frmCarta.nudFees.Value = "0.00"
+        frmHonorarios.nudFees.Value = "0.00"
 
-        frm8.chkIncluir.Checked = False
-        frm8.txtServicios.Text = "We will also (discussion of other services, if any)..."
+        frmCarta.chkIncluir.Checked = False
+        frmCarta.txtServicios.Text = "We will also (discussion of other services, if any)..."
 
-        frm.nombre_txt.Text = ""
-        frm.apellido.Text = ""
-        frm.dtFecha.Value = Now
-        frm.dtExp.Value = Now
-        frm.nupPrecio.Value = 0
-        frm.txtNombreOA.Text = ""
-        frm.nupCantidad.Value = 0
-        frm.saludo_sel.SelectedItem = Nothing
-        frm.dgActivos.Rows.Clear()
-        frm.dgPasivos.Rows.Clear()
-        frm.pueblo.SelectedItem = Nothing
+        frmInfo.nombre_txt.Text = ""
+        frmInfo.apellido.Text = ""
+        frmInfo.dtFecha.Value = Now
+        frmInfo.dtExp.Value = Now
+        frmInfo.nupPrecio.Value = 0
+        frmInfo.txtNombreOA.Text = ""
+        frmInfo.nupCantidad.Value = 0
+        frmInfo.saludo_sel.SelectedItem = Nothing
+        frmInfo.dgActivos.Rows.Clear()
+        frmInfo.dgPasivos.Rows.Clear()
+        frmInfo.pueblo.SelectedItem = Nothing
         ' The grids are emptied and then rebuilt. Loading code indexes asset rows 0 to 8 and
         ' liability rows 0 to 5 right after this call.
-        frm.CargarGrids()
+        frmInfo.CargarGrids()
         ' The personal form is activated last so it is in front after the reset.
-        frm.Activate()
+        frmInfo.Activate()
 
         If strVersion = "Demo" Then
-            frm.DemoMain()
+            frmInfo.DemoMain()
         End If
     End Sub
 
@@ -624,221 +625,221 @@ Public Class frmMain
         Dim strError As String
         strError = ""
         If strVersion = "Demo" Then
-            frm.ActivosDemo()
+            frmInfo.ActivosDemo()
         End If
         ' Only intTipo 2 prefixes each message with the notice that the data can't be saved.
         If intTipo = 2 Then
             strError = "La información no puede ser guardada. "
         End If
-        If Trim(frm.saludo_sel.Text) = "" Then
+        If Trim(frmInfo.saludo_sel.Text) = "" Then
             MsgBox(strError & "Debe escoger el saludo correspondiente.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.saludo_sel.Focus()
+            frmInfo.Activate()
+            frmInfo.saludo_sel.Focus()
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Trim(frm.nombre_txt.Text) = "" Then
+        If Trim(frmInfo.nombre_txt.Text) = "" Then
             MsgBox(strError & "Debe llenar la información del campo 'Nombre'.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.nombre_txt.Focus()
+            frmInfo.Activate()
+            frmInfo.nombre_txt.Focus()
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Trim(frm.apellido.Text) = "" Then
+        If Trim(frmInfo.apellido.Text) = "" Then
             MsgBox(strError & "Debe llenar la información del campo 'Apellidos'.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.apellido.Focus()
+            frmInfo.Activate()
+            frmInfo.apellido.Focus()
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Trim(frm.pueblo.Text) = "" Then
+        If Trim(frmInfo.pueblo.Text) = "" Then
             MsgBox(strError & "Debe escoger el pueblo correspondiente.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.pueblo.Focus()
+            frmInfo.Activate()
+            frmInfo.pueblo.Focus()
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
         ' Int32.TryParse accepts only whole numbers, with optional surrounding spaces. "1500"
         ' passes, while "1,500", "10.50" and an empty cell fail.
-        If Int32.TryParse(frm.dgActivos.Item(1, 0).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 0).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Efectivo'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
+            frmInfo.Activate()
             ' The failing cell is reset to 0 and opened for editing, so the user retypes the value
             ' in place.
-            frm.dgActivos.Item(1, 0).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 0)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.dgActivos.Item(1, 0).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 0)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 1).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 1).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Certificados de Depósito'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 1).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 1)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 1).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 1)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 2).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 2).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Cuentas por Cobrar'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 2).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 2)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 2).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 2)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 3).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 3).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Pólizas de Seguro - Cash Values'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 3).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 3)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 3).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 3)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 4).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 4).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Muebles y Enseres'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 4).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 4)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 4).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 4)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 5).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 5).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Vehículos de Motor'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 5).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 5)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 5).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 5)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 6).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 6).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Joyas'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 6).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 6)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 6).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 6)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 7).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 7).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Opciones de Acciones'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 7).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 7)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 7).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 7)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgActivos.Item(1, 8).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgActivos.Item(1, 8).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del activo 'Otros Activos'.", MsgBoxStyle.Exclamation, "Información Personal - Activos")
-            frm.Activate()
-            frm.dgActivos.Item(1, 8).Value = 0
-            frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 8)
-            frm.dgActivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgActivos.Item(1, 8).Value = 0
+            frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 8)
+            frmInfo.dgActivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgPasivos.Item(1, 0).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgPasivos.Item(1, 0).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Gastos Acumulados por Pagar'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
-            frm.Activate()
-            frm.dgPasivos.Item(1, 0).Value = 0
-            frm.dgPasivos.CurrentCell = frm.dgPasivos.Item(1, 0)
-            frm.dgPasivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgPasivos.Item(1, 0).Value = 0
+            frmInfo.dgPasivos.CurrentCell = frmInfo.dgPasivos.Item(1, 0)
+            frmInfo.dgPasivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgPasivos.Item(1, 1).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgPasivos.Item(1, 1).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Contribuciones por Pagar'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
-            frm.Activate()
-            frm.dgPasivos.Item(1, 1).Value = 0
-            frm.dgPasivos.CurrentCell = frm.dgPasivos.Item(1, 1)
-            frm.dgPasivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgPasivos.Item(1, 1).Value = 0
+            frmInfo.dgPasivos.CurrentCell = frmInfo.dgPasivos.Item(1, 1)
+            frmInfo.dgPasivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgPasivos.Item(1, 2).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgPasivos.Item(1, 2).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Tarjetas de Crédito'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
-            frm.Activate()
-            frm.dgPasivos.Item(1, 2).Value = 0
-            frm.dgPasivos.CurrentCell = frm.dgPasivos.Item(1, 2)
-            frm.dgPasivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgPasivos.Item(1, 2).Value = 0
+            frmInfo.dgPasivos.CurrentCell = frmInfo.dgPasivos.Item(1, 2)
+            frmInfo.dgPasivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgPasivos.Item(1, 3).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgPasivos.Item(1, 3).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Pensión Alimentaria'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
-            frm.Activate()
-            frm.dgPasivos.Item(1, 3).Value = 0
-            frm.dgPasivos.CurrentCell = frm.dgPasivos.Item(1, 3)
-            frm.dgPasivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgPasivos.Item(1, 3).Value = 0
+            frmInfo.dgPasivos.CurrentCell = frmInfo.dgPasivos.Item(1, 3)
+            frmInfo.dgPasivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgPasivos.Item(1, 4).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgPasivos.Item(1, 4).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Líneas de Crédito'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
-            frm.Activate()
-            frm.dgPasivos.Item(1, 4).Value = 0
-            frm.dgPasivos.CurrentCell = frm.dgPasivos.Item(1, 4)
-            frm.dgPasivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgPasivos.Item(1, 4).Value = 0
+            frmInfo.dgPasivos.CurrentCell = frmInfo.dgPasivos.Item(1, 4)
+            frmInfo.dgPasivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
-        If Int32.TryParse(frm.dgPasivos.Item(1, 5).FormattedValue, intX) = False Then
+        If Int32.TryParse(frmInfo.dgPasivos.Item(1, 5).FormattedValue, intX) = False Then
             MsgBox(strError & "Debe escribir un número entero en la cantidad del pasivo 'Otras Deudas'.", MsgBoxStyle.Exclamation, "Información Personal - Pasivos")
-            frm.Activate()
-            frm.dgPasivos.Item(1, 5).Value = 0
-            frm.dgPasivos.CurrentCell = frm.dgPasivos.Item(1, 5)
-            frm.dgPasivos.BeginEdit(True)
+            frmInfo.Activate()
+            frmInfo.dgPasivos.Item(1, 5).Value = 0
+            frmInfo.dgPasivos.CurrentCell = frmInfo.dgPasivos.Item(1, 5)
+            frmInfo.dgPasivos.BeginEdit(True)
             blnValid = False
             blnDispose = False
             Exit Sub
         End If
         ' Row 7 is the stock options asset. Its value is compared as a number late-bound, which
         ' works because the TryParse check above has already passed.
-        If frm.dgActivos.Item(1, 7).Value > 0 Then
-            If frm.nupCantidad.Value = 0 Then
+        If frmInfo.dgActivos.Item(1, 7).Value > 0 Then
+            If frmInfo.nupCantidad.Value = 0 Then
                 MsgBox(strError & "Debe especificar la cantidad de las acciones.", MsgBoxStyle.Exclamation, "Información Personal - Opciones de Acciones")
-                frm.Activate()
-                frm.nupCantidad.Focus()
+                frmInfo.Activate()
+                frmInfo.nupCantidad.Focus()
                 blnValid = False
                 blnDispose = False
                 Exit Sub
             End If
-            If frm.nupPrecio.Value = 0 Then
+            If frmInfo.nupPrecio.Value = 0 Then
                 MsgBox(strError & "Debe especificar el precio de las acciones.", MsgBoxStyle.Exclamation, "Información Personal - Opciones de Acciones")
-                frm.Activate()
-                frm.nupPrecio.Focus()
+                frmInfo.Activate()
+                frmInfo.nupPrecio.Focus()
                 blnValid = False
                 blnDispose = False
                 Exit Sub
             End If
-            If Trim(frm.txtNombreOA.Text) = "" Then
+            If Trim(frmInfo.txtNombreOA.Text) = "" Then
                 MsgBox(strError & "Debe especificar el nombre de las acciones.", MsgBoxStyle.Exclamation, "Información Personal - Opciones de Acciones")
-                frm.Activate()
-                frm.txtNombreOA.Focus()
+                frmInfo.Activate()
+                frmInfo.txtNombreOA.Focus()
                 blnValid = False
                 blnDispose = False
                 Exit Sub
@@ -847,33 +848,33 @@ Public Class frmMain
 
             ' In the demo, the option quantity is forced to 0 before the check below.
             If strVersion = "Demo" Then
-                frm.nupCantidad.Value = 0
+                frmInfo.nupCantidad.Value = 0
 
             End If
 
-            If frm.nupCantidad.Value > 0 Then
+            If frmInfo.nupCantidad.Value > 0 Then
                 ' OK returns the user to the option's market value cell. Cancel clears the whole
                 ' options section and lets validation pass.
                 If MsgBox(strError & "Existe información en la sección de 'Opciones de Acciones', pero no está especificado el valor en el mercado del activo. Presiones 'OK' para entrar el valor del mercado o 'Cancel' para borrar la información de las opciones.", MsgBoxStyle.OkCancel, "Información Personal - Opciones de Acciones") = MsgBoxResult.Ok Then
-                    frm.Activate()
-                    frm.dgActivos.Item(1, 7).Value = 0
-                    frm.dgActivos.CurrentCell = frm.dgActivos.Item(1, 7)
-                    frm.dgActivos.BeginEdit(True)
+                    frmInfo.Activate()
+                    frmInfo.dgActivos.Item(1, 7).Value = 0
+                    frmInfo.dgActivos.CurrentCell = frmInfo.dgActivos.Item(1, 7)
+                    frmInfo.dgActivos.BeginEdit(True)
                     blnValid = False
                     blnDispose = False
                     Exit Sub
                 Else
-                    frm.nupPrecio.Value = 0
-                    frm.txtNombreOA.Text = ""
-                    frm.dtExp.Value = Now
-                    frm.nupCantidad.Value = 0
+                    frmInfo.nupPrecio.Value = 0
+                    frmInfo.txtNombreOA.Text = ""
+                    frmInfo.dtExp.Value = Now
+                    frmInfo.nupCantidad.Value = 0
                 End If
             Else
                 ' With no market value and no quantity, the price, name and expiry date are
                 ' cleared without asking.
-                frm.nupPrecio.Value = 0
-                frm.txtNombreOA.Text = ""
-                frm.dtExp.Value = Now
+                frmInfo.nupPrecio.Value = 0
+                frmInfo.txtNombreOA.Text = ""
+                frmInfo.dtExp.Value = Now
             End If
         End If
     End Sub
@@ -884,7 +885,7 @@ Public Class frmMain
     ''' la". Any salutation not listed, including "CPA", gets the masculine forms.
     ''' </summary>
     Private Sub Spanish(ByRef genero01 As String, ByRef genero02 As String, ByRef genero03 As String)
-        Select Case frm.saludo_sel.Text
+        Select Case frmInfo.saludo_sel.Text
             Case "Dr."
                 genero01 = "l"
             Case "Dra."
@@ -903,7 +904,7 @@ Public Class frmMain
                 genero01 = "l"
         End Select
 
-        Select Case frm.saludo_sel.Text
+        Select Case frmInfo.saludo_sel.Text
             Case "Dr."
                 genero02 = "El"
             Case "Dra."
@@ -922,7 +923,7 @@ Public Class frmMain
                 genero02 = "El"
         End Select
 
-        Select Case frm.saludo_sel.Text
+        Select Case frmInfo.saludo_sel.Text
             Case "Dr."
                 genero03 = "o"
             Case "Dra."
@@ -948,7 +949,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub English(ByRef genero01 As String)
 
-        Select Case frm.saludo_sel.Text
+        Select Case frmInfo.saludo_sel.Text
             Case "Dr."
                 genero01 = "Dr."
             Case "Dra."
@@ -981,11 +982,11 @@ Public Class frmMain
         strFecha = ""
         Select Case intTF
             Case 1
-                dtFecha = frm.dtFecha.Value
+                dtFecha = frmInfo.dtFecha.Value
             Case 2
                 dtFecha = Now
             Case 3
-                dtFecha = frm.dtExp.Value
+                dtFecha = frmInfo.dtExp.Value
         End Select
         If strIdioma = "Spanish" Then
             ' Str puts a leading space before positive numbers, so Trim is needed. Str(5) is " 5".
@@ -1058,18 +1059,18 @@ Public Class frmMain
     ''' </summary>
     Private Sub cmdCrear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCrear.Click
         Dim intX As Integer
-        For intX = 0 To frm4.lvNegocios.Items.Count - 1 Step 1
+        For intX = 0 To frmNegocio.lvNegocios.Items.Count - 1 Step 1
             ' Column 6 text is compared as a number, so it must hold numeric text. Loading pads
             ' missing values with "0".
-            If frm4.lvNegocios.Items(intX).SubItems(6).Text = 0 Then
-                If frm4.lvNegocioAnt.Items(intX).SubItems(6).Text > 0 Or frm4.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
-                    MessageBox.Show("Falta entar la información del negocio '" & frm4.lvNegocios.Items(intX).SubItems(1).Text & "' del año " & frm4.TabCorriente.Text & ", para poder generar el informe.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            If frmNegocio.lvNegocios.Items(intX).SubItems(6).Text = 0 Then
+                If frmNegocio.lvNegocioAnt.Items(intX).SubItems(6).Text > 0 Or frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
+                    MessageBox.Show("Falta entar la información del negocio '" & frmNegocio.lvNegocios.Items(intX).SubItems(1).Text & "' del año " & frmNegocio.TabCorriente.Text & ", para poder generar el informe.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
             Else
-                If frm4.lvNegocioAnt.Items(intX).SubItems(6).Text = 0 Then
-                    If frm4.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
-                        MessageBox.Show("Falta entar la información del negocio '" & frm4.lvNegocios.Items(intX).SubItems(1).Text & "' del año " & frm4.TabAnt.Text & ", para poder generar el informe.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                If frmNegocio.lvNegocioAnt.Items(intX).SubItems(6).Text = 0 Then
+                    If frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
+                        MessageBox.Show("Falta entar la información del negocio '" & frmNegocio.lvNegocios.Items(intX).SubItems(1).Text & "' del año " & frmNegocio.TabAnt.Text & ", para poder generar el informe.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Exit Sub
                     End If
                 End If
@@ -1084,16 +1085,16 @@ Public Class frmMain
     ''' </summary>
     Private Sub cmdCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCreate.Click
         Dim intX As Integer
-        For intX = 0 To frm4.lvNegocios.Items.Count - 1 Step 1
-            If frm4.lvNegocios.Items(intX).SubItems(6).Text = 0 Then
-                If frm4.lvNegocioAnt.Items(intX).SubItems(6).Text > 0 Or frm4.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
-                    MessageBox.Show("Missing information for the business '" & frm4.lvNegocios.Items(intX).SubItems(1).Text & "' for the year " & frm4.TabCorriente.Text & ", to generate the report.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        For intX = 0 To frmNegocio.lvNegocios.Items.Count - 1 Step 1
+            If frmNegocio.lvNegocios.Items(intX).SubItems(6).Text = 0 Then
+                If frmNegocio.lvNegocioAnt.Items(intX).SubItems(6).Text > 0 Or frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
+                    MessageBox.Show("Missing information for the business '" & frmNegocio.lvNegocios.Items(intX).SubItems(1).Text & "' for the year " & frmNegocio.TabCorriente.Text & ", to generate the report.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
             Else
-                If frm4.lvNegocioAnt.Items(intX).SubItems(6).Text = 0 Then
-                    If frm4.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
-                        MessageBox.Show("Missing information for the business '" & frm4.lvNegocios.Items(intX).SubItems(1).Text & "' for the year " & frm4.TabAnt.Text & ", to generate the report.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                If frmNegocio.lvNegocioAnt.Items(intX).SubItems(6).Text = 0 Then
+                    If frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(6).Text > 0 Then
+                        MessageBox.Show("Missing information for the business '" & frmNegocio.lvNegocios.Items(intX).SubItems(1).Text & "' for the year " & frmNegocio.TabAnt.Text & ", to generate the report.", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Exit Sub
                     End If
                 End If
@@ -1164,182 +1165,182 @@ Public Class frmMain
             sw.WriteLine("IP***")
             ' The date is written as the control's display text. It is read back with CDate under
             ' whatever culture is current at load time.
-            sw.WriteLine(Trim(frm.saludo_sel.Text) & "&@&" & Trim(frm.nombre_txt.Text) & "&@&" & Trim(frm.apellido.Text) & "&@&" & Trim(frm.pueblo.Text) & "&@&" & Trim(frm.dtFecha.Text))
+            sw.WriteLine(Trim(frmInfo.saludo_sel.Text) & "&@&" & Trim(frmInfo.nombre_txt.Text) & "&@&" & Trim(frmInfo.apellido.Text) & "&@&" & Trim(frmInfo.pueblo.Text) & "&@&" & Trim(frmInfo.dtFecha.Text))
             ' No field may contain "&@&" or a line break. The reader splits on the first separator
             ' it finds, so either one would shift every later field.
-            sw.WriteLine(Trim(frm.dgActivos.Rows(0).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(1).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(2).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(3).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(4).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(5).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(6).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(7).Cells(1).Value) & "&@&" & Trim(frm.dgActivos.Rows(8).Cells(1).Value))
-            sw.WriteLine(Trim(frm.dgPasivos.Rows(0).Cells(1).Value) & "&@&" & Trim(frm.dgPasivos.Rows(1).Cells(1).Value) & "&@&" & Trim(frm.dgPasivos.Rows(2).Cells(1).Value) & "&@&" & Trim(frm.dgPasivos.Rows(3).Cells(1).Value) & "&@&" & Trim(frm.dgPasivos.Rows(4).Cells(1).Value) & "&@&" & Trim(frm.dgPasivos.Rows(5).Cells(1).Value))
+            sw.WriteLine(Trim(frmInfo.dgActivos.Rows(0).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(1).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(2).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(3).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(4).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(5).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(6).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(7).Cells(1).Value) & "&@&" & Trim(frmInfo.dgActivos.Rows(8).Cells(1).Value))
+            sw.WriteLine(Trim(frmInfo.dgPasivos.Rows(0).Cells(1).Value) & "&@&" & Trim(frmInfo.dgPasivos.Rows(1).Cells(1).Value) & "&@&" & Trim(frmInfo.dgPasivos.Rows(2).Cells(1).Value) & "&@&" & Trim(frmInfo.dgPasivos.Rows(3).Cells(1).Value) & "&@&" & Trim(frmInfo.dgPasivos.Rows(4).Cells(1).Value) & "&@&" & Trim(frmInfo.dgPasivos.Rows(5).Cells(1).Value))
             ' Str always writes a period as the decimal point and puts a leading space before
             ' positive numbers. Trim removes that space.
-            sw.WriteLine(Trim(Str(frm.nupCantidad.Value)) & "&@&" & Trim(Str(frm.nupPrecio.Value)) & "&@&" & Trim(frm.txtNombreOA.Text) & "&@&" & Trim(frm.dtExp.Text))
+            sw.WriteLine(Trim(Str(frmInfo.nupCantidad.Value)) & "&@&" & Trim(Str(frmInfo.nupPrecio.Value)) & "&@&" & Trim(frmInfo.txtNombreOA.Text) & "&@&" & Trim(frmInfo.dtExp.Text))
             'Activos de Capital
-            If frm2.lvActivosCapital.Items.Count > 0 Then
-                For intX = 0 To frm2.lvActivosCapital.Items.Count - 1 Step 1
+            If frmCapital.lvActivosCapital.Items.Count > 0 Then
+                For intX = 0 To frmCapital.lvActivosCapital.Items.Count - 1 Step 1
                     sw.WriteLine("AC***")
-                    sw.WriteLine(frm2.lvActivosCapital.Items(intX).Text & "&@&" & frm2.lvActivosCapital.Items(intX).SubItems(1).Text _
-                                & "&@&" & frm2.lvActivosCapital.Items(intX).SubItems(2).Text & "&@&" & frm2.lvActivosCapital.Items(intX).SubItems(3).Text _
-                                & "&@&" & frm2.lvActivosCapital.Items(intX).SubItems(4).Text)
+                    sw.WriteLine(frmCapital.lvActivosCapital.Items(intX).Text & "&@&" & frmCapital.lvActivosCapital.Items(intX).SubItems(1).Text _
+                                & "&@&" & frmCapital.lvActivosCapital.Items(intX).SubItems(2).Text & "&@&" & frmCapital.lvActivosCapital.Items(intX).SubItems(3).Text _
+                                & "&@&" & frmCapital.lvActivosCapital.Items(intX).SubItems(4).Text)
 
 
                 Next
             End If
             'Negocios
-            If frm4.lvNegocios.Items.Count > 0 Then
+            If frmNegocio.lvNegocios.Items.Count > 0 Then
                 ' Each business is written as NG***, three 23-field lines (current year, prior
                 ' year, year before, columns 0 to 22), then DNG***, then three 55-field lines
                 ' (columns 23 to 77). Every item in all three lists must have 78 subitems, and the
                 ' lists must be the same length.
-                For intX = 0 To frm4.lvNegocios.Items.Count - 1 Step 1
+                For intX = 0 To frmNegocio.lvNegocios.Items.Count - 1 Step 1
                     sw.WriteLine("NG***")
-                    sw.WriteLine(frm4.lvNegocios.Items(intX).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(1).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(2).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(3).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(4).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(5).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(6).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(7).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(8).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(9).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(10).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(11).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(12).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(13).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(14).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(15).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(16).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(17).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(18).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(19).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(20).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(21).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(22).Text)
+                    sw.WriteLine(frmNegocio.lvNegocios.Items(intX).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(1).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(2).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(3).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(4).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(5).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(6).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(7).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(8).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(9).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(10).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(11).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(12).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(13).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(14).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(15).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(16).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(17).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(18).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(19).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(20).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(21).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(22).Text)
 
-                    sw.WriteLine(frm4.lvNegocioAnt.Items(intX).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(1).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(2).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(3).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(4).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(5).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(6).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(7).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(8).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(9).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(10).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(11).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(12).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(13).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(14).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(15).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(16).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(17).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(18).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(19).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(20).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(21).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(22).Text)
+                    sw.WriteLine(frmNegocio.lvNegocioAnt.Items(intX).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(1).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(2).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(3).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(4).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(5).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(6).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(7).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(8).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(9).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(10).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(11).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(12).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(13).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(14).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(15).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(16).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(17).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(18).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(19).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(20).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(21).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(22).Text)
 
-                    sw.WriteLine(frm4.lvNegocioAntAnt.Items(intX).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(1).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(2).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(3).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(4).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(5).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(6).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(7).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(8).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(9).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(10).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(11).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(12).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(13).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(14).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(15).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(16).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(17).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(18).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(19).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(20).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(21).Text _
-                            & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(22).Text)
+                    sw.WriteLine(frmNegocio.lvNegocioAntAnt.Items(intX).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(1).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(2).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(3).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(4).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(5).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(6).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(7).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(8).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(9).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(10).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(11).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(12).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(13).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(14).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(15).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(16).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(17).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(18).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(19).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(20).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(21).Text _
+                            & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(22).Text)
 
 
                     ' OpenToolStripMenuItem_Click uses this marker to tell the detail block from
                     ' the next record. It accepts the detail lines only when they split into
                     ' exactly 55 fields.
                     sw.WriteLine("DNG***")
-                    sw.WriteLine(frm4.lvNegocios.Items(intX).SubItems(23).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(24).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(25).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(26).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(27).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(28).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(29).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(30).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(31).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(32).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(33).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(34).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(35).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(36).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(37).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(38).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(39).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(40).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(41).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(42).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(43).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(44).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(45).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(46).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(47).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(48).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(49).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(50).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(51).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(52).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(53).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(54).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(55).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(56).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(57).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(58).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(59).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(60).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(61).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(62).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(63).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(64).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(65).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(66).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(67).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(68).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(69).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(70).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(71).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(72).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(73).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(74).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(75).Text & "&@&" & frm4.lvNegocios.Items(intX).SubItems(76).Text _
-                                & "&@&" & frm4.lvNegocios.Items(intX).SubItems(77).Text)
+                    sw.WriteLine(frmNegocio.lvNegocios.Items(intX).SubItems(23).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(24).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(25).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(26).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(27).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(28).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(29).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(30).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(31).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(32).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(33).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(34).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(35).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(36).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(37).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(38).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(39).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(40).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(41).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(42).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(43).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(44).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(45).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(46).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(47).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(48).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(49).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(50).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(51).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(52).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(53).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(54).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(55).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(56).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(57).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(58).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(59).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(60).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(61).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(62).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(63).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(64).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(65).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(66).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(67).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(68).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(69).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(70).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(71).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(72).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(73).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(74).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(75).Text & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(76).Text _
+                                & "&@&" & frmNegocio.lvNegocios.Items(intX).SubItems(77).Text)
 
-                    sw.WriteLine(frm4.lvNegocioAnt.Items(intX).SubItems(23).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(24).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(25).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(26).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(27).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(28).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(29).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(30).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(31).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(32).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(33).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(34).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(35).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(36).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(37).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(38).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(39).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(40).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(41).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(42).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(43).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(44).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(45).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(46).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(47).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(48).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(49).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(50).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(51).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(52).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(53).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(54).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(55).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(56).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(57).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(58).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(59).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(60).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(61).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(62).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(63).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(64).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(65).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(66).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(67).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(68).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(69).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(70).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(71).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(72).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(73).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(74).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(75).Text & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(76).Text _
-                                & "&@&" & frm4.lvNegocioAnt.Items(intX).SubItems(77).Text)
+                    sw.WriteLine(frmNegocio.lvNegocioAnt.Items(intX).SubItems(23).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(24).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(25).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(26).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(27).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(28).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(29).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(30).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(31).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(32).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(33).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(34).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(35).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(36).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(37).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(38).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(39).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(40).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(41).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(42).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(43).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(44).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(45).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(46).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(47).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(48).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(49).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(50).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(51).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(52).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(53).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(54).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(55).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(56).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(57).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(58).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(59).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(60).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(61).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(62).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(63).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(64).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(65).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(66).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(67).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(68).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(69).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(70).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(71).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(72).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(73).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(74).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(75).Text & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(76).Text _
+                                & "&@&" & frmNegocio.lvNegocioAnt.Items(intX).SubItems(77).Text)
 
-                    sw.WriteLine(frm4.lvNegocioAntAnt.Items(intX).SubItems(23).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(24).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(25).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(26).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(27).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(28).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(29).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(30).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(31).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(32).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(33).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(34).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(35).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(36).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(37).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(38).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(39).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(40).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(41).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(42).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(43).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(44).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(45).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(46).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(47).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(48).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(49).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(50).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(51).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(52).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(53).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(54).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(55).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(56).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(57).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(58).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(59).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(60).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(61).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(62).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(63).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(64).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(65).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(66).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(67).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(68).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(69).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(70).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(71).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(72).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(73).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(74).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(75).Text & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(76).Text _
-                                & "&@&" & frm4.lvNegocioAntAnt.Items(intX).SubItems(77).Text)
+                    sw.WriteLine(frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(23).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(24).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(25).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(26).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(27).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(28).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(29).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(30).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(31).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(32).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(33).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(34).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(35).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(36).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(37).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(38).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(39).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(40).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(41).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(42).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(43).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(44).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(45).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(46).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(47).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(48).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(49).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(50).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(51).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(52).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(53).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(54).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(55).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(56).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(57).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(58).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(59).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(60).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(61).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(62).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(63).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(64).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(65).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(66).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(67).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(68).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(69).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(70).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(71).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(72).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(73).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(74).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(75).Text & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(76).Text _
+                                & "&@&" & frmNegocio.lvNegocioAntAnt.Items(intX).SubItems(77).Text)
 
                 Next
             End If
             'Deudas a Largo Plazo
-            If frm3.lvDeudas.Items.Count > 0 Then
-                For intX = 0 To frm3.lvDeudas.Items.Count - 1 Step 1
+            If frmDeudas.lvDeudas.Items.Count > 0 Then
+                For intX = 0 To frmDeudas.lvDeudas.Items.Count - 1 Step 1
                     sw.WriteLine("DLP***")
-                    sw.WriteLine(frm3.lvDeudas.Items(intX).Text & "&@&" & frm3.lvDeudas.Items(intX).SubItems(1).Text _
-                                & "&@&" & frm3.lvDeudas.Items(intX).SubItems(2).Text & "&@&" & frm3.lvDeudas.Items(intX).SubItems(3).Text _
-                                & "&@&" & frm3.lvDeudas.Items(intX).SubItems(4).Text)
+                    sw.WriteLine(frmDeudas.lvDeudas.Items(intX).Text & "&@&" & frmDeudas.lvDeudas.Items(intX).SubItems(1).Text _
+                                & "&@&" & frmDeudas.lvDeudas.Items(intX).SubItems(2).Text & "&@&" & frmDeudas.lvDeudas.Items(intX).SubItems(3).Text _
+                                & "&@&" & frmDeudas.lvDeudas.Items(intX).SubItems(4).Text)
                 Next
             End If
             'Ingresos
-            If frm5.lvIngresos.Items.Count > 0 Then
-                For intX = 0 To frm5.lvIngresos.Items.Count - 1 Step 1
+            If frmIngreso.lvIngresos.Items.Count > 0 Then
+                For intX = 0 To frmIngreso.lvIngresos.Items.Count - 1 Step 1
                     sw.WriteLine("ING***")
-                    sw.WriteLine(frm5.lvIngresos.Items(intX).Text & "&@&" & frm5.lvIngresos.Items(intX).SubItems(1).Text _
-                                & "&@&" & frm5.lvIngresos.Items(intX).SubItems(2).Text & "&@&" & frm5.lvIngresos.Items(intX).SubItems(3).Text _
-                                & "&@&" & frm5.lvIngresos.Items(intX).SubItems(4).Text & "&@&" & frm5.lvIngresos.Items(intX).SubItems(5).Text)
+                    sw.WriteLine(frmIngreso.lvIngresos.Items(intX).Text & "&@&" & frmIngreso.lvIngresos.Items(intX).SubItems(1).Text _
+                                & "&@&" & frmIngreso.lvIngresos.Items(intX).SubItems(2).Text & "&@&" & frmIngreso.lvIngresos.Items(intX).SubItems(3).Text _
+                                & "&@&" & frmIngreso.lvIngresos.Items(intX).SubItems(4).Text & "&@&" & frmIngreso.lvIngresos.Items(intX).SubItems(5).Text)
                 Next
             End If
             sw.Close()
@@ -1408,7 +1409,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         Dim intRes As Integer
-        If Trim(frm.saludo_sel.Text) <> "" Or Trim(frm.nombre_txt.Text) <> "" Or Trim(frm.apellido.Text) <> "" Or Trim(frm.pueblo.Text) <> "" Then
+        If Trim(frmInfo.saludo_sel.Text) <> "" Or Trim(frmInfo.nombre_txt.Text) <> "" Or Trim(frmInfo.apellido.Text) <> "" Or Trim(frmInfo.pueblo.Text) <> "" Then
             intRes = MsgBox("¿Desea guardar el archivo de datos?", MsgBoxStyle.YesNoCancel, "Guardar")
             If intRes = MsgBoxResult.Cancel Then
                 Exit Sub
@@ -1421,7 +1422,7 @@ Public Class frmMain
             ' first, and a save that fails or is cancelled keeps the form as it is.
             BorrarApp()
             strDocument = ""
-            frm.Activate()
+            frmInfo.Activate()
         End If
 
     End Sub
@@ -1451,31 +1452,31 @@ Public Class frmMain
     ''' caller must set blnValid to True first, and messages are prefixed with strMensaje.
     ''' </summary>
     Private Sub ValidacionEngage(ByRef blnValid As Boolean)
-        If Trim(frm.saludo_sel.Text) = "" Then
+        If Trim(frmInfo.saludo_sel.Text) = "" Then
             MsgBox(strMensaje & "Debe escoger el saludo correspondiente.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.saludo_sel.Focus()
+            frmInfo.Activate()
+            frmInfo.saludo_sel.Focus()
             blnValid = False
             Exit Sub
         End If
-        If Trim(frm.nombre_txt.Text) = "" Then
+        If Trim(frmInfo.nombre_txt.Text) = "" Then
             MsgBox(strMensaje & "Debe llenar la información del campo 'Nombre'.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.nombre_txt.Focus()
+            frmInfo.Activate()
+            frmInfo.nombre_txt.Focus()
             blnValid = False
             Exit Sub
         End If
-        If Trim(frm.apellido.Text) = "" Then
+        If Trim(frmInfo.apellido.Text) = "" Then
             MsgBox(strMensaje & "Debe llenar la información del campo 'Apellidos'.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.apellido.Focus()
+            frmInfo.Activate()
+            frmInfo.apellido.Focus()
             blnValid = False
             Exit Sub
         End If
-        If Trim(frm.pueblo.Text) = "" Then
+        If Trim(frmInfo.pueblo.Text) = "" Then
             MsgBox(strMensaje & "Debe escoger el pueblo correspondiente.", MsgBoxStyle.Exclamation, "Información Personal")
-            frm.Activate()
-            frm.pueblo.Focus()
+            frmInfo.Activate()
+            frmInfo.pueblo.Focus()
             blnValid = False
         End If
 
