@@ -1,7 +1,6 @@
 Partial Public Class frmNegocios
     Inherits System.Windows.Forms.Form
 
-#Region "Proc. Public"
     ''' <summary>
     ''' Appends one business as a new row at the same index in lvNegocios, lvNegocioAnt and
     ''' lvNegocioAntAnt. Each value is identified only by its position, so this order sets the
@@ -252,6 +251,5 @@ Partial Public Class frmNegocios
             lvNegocioAntAnt.Items(intRow).SubItems.Add("0")
         End If
     End Sub
-#End Region
 
 End Class

@@ -169,10 +169,6 @@ Partial Public Class frmNegocios
     Friend WithEvents Label10 As Label
     Friend WithEvents txtCostoAnt As TextBox
     Friend WithEvents Panel1 As Panel
-    ''' <summary>
-    ''' A ToolTip is a component, not a control. It never appears in a form's Controls collection,
-    ''' and its text is set separately for each control it describes.
-    ''' </summary>
     Friend WithEvents ToolTip1 As ToolTip
     Friend WithEvents ColumnHeader127 As ColumnHeader
     Friend WithEvents ColumnHeader128 As ColumnHeader
@@ -224,13 +220,13 @@ Partial Public Class frmNegocios
     Friend WithEvents ColumnHeader172 As ColumnHeader
 
     ''' <summary>
-    ''' Dim at class level makes this a Private field shared by all code in the class. An Integer
-    ''' field starts at 0, so 0 is also what is read before any assignment.
+    ''' Index of the selected business, the same in the three year lists, or -1 when none is
+    ''' selected. It is set to -1 on load and after a delete.
     ''' </summary>
     Dim intIndiceLocal As Integer
     ''' <summary>
-    ''' Private field that starts as False until it is set. Code that reads it before any assignment
-    ''' sees False.
+    ''' True between the first Edit click, which loads the business, and the second, which saves
+    ''' it.
     ''' </summary>
     Dim blnEdit As Boolean
     ''' <summary>
@@ -238,8 +234,7 @@ Partial Public Class frmNegocios
     ''' </summary>
     Dim intAñoEdit As Integer
     ''' <summary>
-    ''' Declared with Dim, so the field is Private. Without WithEvents, no Handles clause can name
-    ''' it, and any events of frmGastosNegocio must be wired with AddHandler. It is created with
+    ''' The expense detail dialog, with the expenses of each of the three years. It is created with
     ''' this form, so it exists before frmNegocios_Load shows it.
     ''' </summary>
     Dim frmD As New frmGastosNegocio
