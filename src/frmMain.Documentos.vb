@@ -95,19 +95,18 @@ Partial Public Class frmMain
         End If
 
         Dim strInfo() As String = InfoCompañia()
-        Dim genero01 As String = ""
-        Dim genero02 As String = ""
-        Dim genero03 As String = ""
-        Dim strSaludo As String
+        Dim strArticuloDe As String = ""
+        Dim strArticulo As String = ""
+        Dim strTerminacion As String = ""
+        Dim strSaludo As String = ""
         If strIdioma = "Spanish" Then
-            Spanish(genero01, genero02, genero03)
+            Spanish(strArticuloDe, strArticulo, strTerminacion)
             strSaludo = Trim(frmInfo.saludo_sel.Text)
         Else
-            English(genero01)
-            strSaludo = genero01
+            English(strSaludo)
         End If
         Dim strCliente As String = strSaludo & " " & Trim(frmInfo.nombre_txt.Text) & " " & Trim(frmInfo.apellido.Text)
-        Dim strClienteDe As String = Idioma(strIdioma, "de" & genero01 & " ", "of ") & strCliente
+        Dim strClienteDe As String = Idioma(strIdioma, "de" & strArticuloDe & " ", "of ") & strCliente
         Dim strFecha As String = Fecha(1, strIdioma)
         Dim intX As Integer
         Dim dblValor As Double
@@ -248,7 +247,7 @@ Partial Public Class frmMain
         End Select
 
         Dim strDocumento As String = strTitulo & vbCrLf & vbCrLf & strCliente & vbCrLf & Trim(frmInfo.pueblo.Text) & vbCrLf & vbCrLf &
-            Idioma(strIdioma, "Estimad" & genero03 & " " & strCliente & ":", "Dear " & strCliente & ":") & vbCrLf & vbCrLf & strInforme & vbCrLf & vbCrLf &
+            Idioma(strIdioma, "Estimad" & strTerminacion & " " & strCliente & ":", "Dear " & strCliente & ":") & vbCrLf & vbCrLf & strInforme & vbCrLf & vbCrLf &
             strInfo(0) & vbCrLf & Idioma(strIdioma, "Licencia Núm. ", "License No. ") & strInfo(8) & vbCrLf & Fecha(2, strIdioma) & vbCrLf & vbCrLf & vbCrLf &
             strCliente & vbCrLf & Idioma(strIdioma, "Estado de Situación Financiera", "Statement of Financial Condition") & vbCrLf & strFecha & vbCrLf & vbCrLf &
             Idioma(strIdioma, "ACTIVOS", "ASSETS") & vbCrLf
@@ -296,9 +295,9 @@ Partial Public Class frmMain
         frmCarta.ShowDialog()
 
         Dim strInfo() As String = InfoCompañia()
-        Dim genero01 As String = ""
-        English(genero01)
-        Dim strCliente As String = genero01 & " " & Trim(frmInfo.nombre_txt.Text) & " " & Trim(frmInfo.apellido.Text)
+        Dim strSaludo As String = ""
+        English(strSaludo)
+        Dim strCliente As String = strSaludo & " " & Trim(frmInfo.nombre_txt.Text) & " " & Trim(frmInfo.apellido.Text)
         Dim strTrabajo As String = "compile"
         If strTipoEstado = "R" Then
             strTrabajo = "review"

@@ -880,66 +880,67 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The three outputs are Spanish gender forms chosen by salutation. genero01 is a suffix: "l"
-    ''' has no space, and " la" starts with one. For example, "de" &amp; genero01 gives "del" or "de
-    ''' la". Any salutation not listed, including "CPA", gets the masculine forms.
+    ''' The three outputs are Spanish gender forms chosen by salutation. strArticuloDe is a suffix:
+    ''' "l" has no space, and " la" starts with one. For example, "de" &amp; strArticuloDe gives
+    ''' "del" or "de la". strArticulo is "El" or "La", and strTerminacion "o" or "a". Any
+    ''' salutation not listed, including "CPA", gets the masculine forms.
     ''' </summary>
-    Private Sub Spanish(ByRef genero01 As String, ByRef genero02 As String, ByRef genero03 As String)
+    Private Sub Spanish(ByRef strArticuloDe As String, ByRef strArticulo As String, ByRef strTerminacion As String)
         Select Case frmInfo.saludo_sel.Text
             Case "Dr."
-                genero01 = "l"
+                strArticuloDe = "l"
             Case "Dra."
-                genero01 = " la"
+                strArticuloDe = " la"
             Case "Lcda."
-                genero01 = " la"
+                strArticuloDe = " la"
             Case "Lcdo."
-                genero01 = "l"
+                strArticuloDe = "l"
             Case "Sr."
-                genero01 = "l"
+                strArticuloDe = "l"
             Case "Sra."
-                genero01 = " la"
+                strArticuloDe = " la"
             Case "Srta."
-                genero01 = " la"
+                strArticuloDe = " la"
             Case Else
-                genero01 = "l"
+                strArticuloDe = "l"
         End Select
 
         Select Case frmInfo.saludo_sel.Text
             Case "Dr."
-                genero02 = "El"
+                strArticulo = "El"
             Case "Dra."
-                genero02 = "La"
+                strArticulo = "La"
             Case "Lcda."
-                genero02 = "La"
+                strArticulo = "La"
             Case "Lcdo."
-                genero02 = "El"
+                strArticulo = "El"
             Case "Sr."
-                genero02 = "El"
+                strArticulo = "El"
             Case "Sra."
-                genero02 = "La"
+                strArticulo = "La"
             Case "Srta."
-                genero02 = "La"
+                strArticulo = "La"
             Case Else
-                genero02 = "El"
+                strArticulo = "El"
         End Select
 
         Select Case frmInfo.saludo_sel.Text
             Case "Dr."
-                genero03 = "o"
+                strTerminacion = "o"
             Case "Dra."
-                genero03 = "a"
+                strTerminacion = "a"
             Case "Lcda."
-                genero03 = "a"
+                strTerminacion = "a"
             Case "Lcdo."
-                genero03 = "o"
+                strTerminacion = "o"
             Case "Sr."
-                genero03 = "o"
+                strTerminacion = "o"
             Case "Sra."
-                genero03 = "a"
+                strTerminacion = "a"
             Case "Srta."
-                genero03 = "a"
+                strTerminacion = "a"
             Case Else
-                genero03 = "o"
+                strTerminacion = "o"
         End Select
     End Sub
 
@@ -947,27 +948,27 @@ Public Class frmMain
     ''' Spanish salutations are mapped to English ones. Lcdo. and Lcda. become "Atty.", and any
     ''' salutation not listed becomes "Mr.".
     ''' </summary>
-    Private Sub English(ByRef genero01 As String)
+    Private Sub English(ByRef strSaludo As String)
 
         Select Case frmInfo.saludo_sel.Text
             Case "Dr."
-                genero01 = "Dr."
+                strSaludo = "Dr."
             Case "Dra."
-                genero01 = "Dr."
+                strSaludo = "Dr."
             Case "Lcda."
-                genero01 = "Atty."
+                strSaludo = "Atty."
             Case "Lcdo."
-                genero01 = "Atty."
+                strSaludo = "Atty."
             Case "Sr."
-                genero01 = "Mr."
+                strSaludo = "Mr."
             Case "Sra."
-                genero01 = "Mrs."
+                strSaludo = "Mrs."
             Case "Srta."
-                genero01 = "Ms."
+                strSaludo = "Ms."
             Case "CPA"
-                genero01 = "CPA"
+                strSaludo = "CPA"
             Case Else
-                genero01 = "Mr."
+                strSaludo = "Mr."
         End Select
 
     End Sub
