@@ -427,6 +427,13 @@ Public Class frmGastosNegocio
         Me.Enabled = True
     End Sub
     ''' <summary>
+    ''' Mono turns what is typed into the type of the value that the cell holds, and an Integer 0
+    ''' refuses letters. Held as its text, the amount keeps what was typed, as on .NET, for Validacion.
+    ''' </summary>
+    Private Sub dgGastos_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles dgGastos.CellBeginEdit, dgGastoAnt.CellBeginEdit, dgGastoAntAnt.CellBeginEdit
+        sender(e.ColumnIndex, e.RowIndex).Value = sender(e.ColumnIndex, e.RowIndex).FormattedValue
+    End Sub
+    ''' <summary>
     ''' Sets blnValid to False on the first bad grid cell and otherwise leaves it unchanged, so the
     ''' caller must pass True. It checks the current year, then the previous year, then the one
     ''' before, and stops at the first failure. As a result, only one problem is reported per click.

@@ -102,27 +102,27 @@ Public Class frmInfoPersonal
     Public Sub ActivosDemo()
 
         ' CERTIFICADOS DE DEPOSITO
-        If dgActivos.Rows(1).Cells(1).Value <> 0 Then
+        If Val(dgActivos.Rows(1).Cells(1).Value) <> 0 Then
             dgActivos.Rows(1).Cells(1).Value = 0
             MsgBox("La versión demo no permite el uso del activo 'Certificados de Depósito'", MsgBoxStyle.Information, "Demo")
         End If
         ' POLIZAS DE SEGURO
-        If dgActivos.Rows(3).Cells(1).Value <> 0 Then
+        If Val(dgActivos.Rows(3).Cells(1).Value) <> 0 Then
             dgActivos.Rows(3).Cells(1).Value = 0
             MsgBox("La versión demo no permite el uso del activo 'Pólizas de Seguro'", MsgBoxStyle.Information, "Demo")
         End If
         ' MUEBLES Y ENSERES
-        If dgActivos.Rows(4).Cells(1).Value <> 0 Then
+        If Val(dgActivos.Rows(4).Cells(1).Value) <> 0 Then
             dgActivos.Rows(4).Cells(1).Value = 0
             MsgBox("La versión demo no permite el uso del activo 'Muebles y Enseres'", MsgBoxStyle.Information, "Demo")
         End If
         ' JOYAS
-        If dgActivos.Rows(6).Cells(1).Value <> 0 Then
+        If Val(dgActivos.Rows(6).Cells(1).Value) <> 0 Then
             dgActivos.Rows(6).Cells(1).Value = 0
             MsgBox("La versión demo no permite el uso del activo 'Joyas'", MsgBoxStyle.Information, "Demo")
         End If
         ' OPCIONES DE ACCIONES
-        If dgActivos.Rows(7).Cells(1).Value <> 0 Then
+        If Val(dgActivos.Rows(7).Cells(1).Value) <> 0 Then
             dgActivos.Rows(7).Cells(1).Value = 0
             MsgBox("La versión demo no permite el uso del activo 'Opciones de Acciones'", MsgBoxStyle.Information, "Demo")
         End If
@@ -135,6 +135,15 @@ Public Class frmInfoPersonal
         ' LLAMADAS A LA VERSION DEMO
         If strVersion = "Demo" Then ActivosDemo()
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono turns what is typed into the type of the value that the cell holds, and an Integer 0
+    ''' refuses letters. Held as its text, the amount keeps what was typed, as on .NET, for
+    ''' frmMain.Validacion.
+    ''' </summary>
+    Private Sub dgActivos_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgActivos.CellBeginEdit, dgPasivos.CellBeginEdit
+        sender(e.ColumnIndex, e.RowIndex).Value = sender(e.ColumnIndex, e.RowIndex).FormattedValue
     End Sub
 
 End Class

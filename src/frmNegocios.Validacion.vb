@@ -367,5 +367,13 @@ Partial Public Class frmNegocios
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono turns what is typed into the type of the value that the cell holds, and an Integer 0
+    ''' refuses letters. Held as its text, the amount keeps what was typed, as on .NET, for Validacion.
+    ''' </summary>
+    Private Sub dgActivos_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgActivos.CellBeginEdit
+        dgActivos(e.ColumnIndex, e.RowIndex).Value = dgActivos(e.ColumnIndex, e.RowIndex).FormattedValue
+    End Sub
+
 
 End Class

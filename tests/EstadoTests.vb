@@ -67,6 +67,23 @@ Public Class EstadoTests
     End Sub
 
     <Fact>
+    Public Sub LetrasEscritasEnUnaCantidadDetienenElEstado()
+        EnUI(Sub()
+                 Dim frmPrincipal As frmMain = Principal()
+                 Dim frmP As frmInfoPersonal = Hijo(Of frmInfoPersonal)(frmPrincipal)
+                 frmP.saludo_sel.Text = "Sra." : frmP.nombre_txt.Text = "Ana" : frmP.apellido.Text = "Rivera" : frmP.pueblo.Text = "Ponce"
+                 ' Joyas, which Demo refuses, is checked first, by frmInfoPersonal.ActivosDemo.
+                 Escribir(frmP.dgActivos, 6, "xyz")
+                 Escribir(frmP.dgActivos, 2, "abc")
+                 File.Delete("Documento1.txt")
+                 Responder("OK")
+                 frmPrincipal.cmdCrear.PerformClick()
+                 Assert.Equal({"Información Personal - Activos|Debe escribir un número entero en la cantidad del activo 'Cuentas por Cobrar'."}, lstMensajes)
+                 Assert.False(File.Exists("Documento1.txt"))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnNegocioSinLasVentasDelAñoCorrienteDetieneElEstado()
         EnUI(Sub()
                  Dim frmPrincipal As frmMain = Principal()

@@ -42,4 +42,23 @@ Public Class NegociosTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub LetrasEscritasEnElDetalleDeGastosSePidenDeNuevoYElDetalleSeReabreTrasAñadir()
+        EnUI(Sub()
+                 Dim frmN As frmNegocios = Hijo(Of frmNegocios)(Principal())
+                 frmN.txtNombre.Text = "Taller" : frmN.txtDescripcion.Text = "Mecánica" : frmN.cbPueblo.Text = "Ponce"
+                 Responder(Dialogo(Of frmGastosNegocio)(Sub(frmG)
+                                                            Escribir(frmG.dgGastos, 2, "abc")
+                                                            Pulsar(frmG.cmdSubmit)
+                                                        End Sub), "OK",
+                           Dialogo(Of frmGastosNegocio)(Sub(frmG) Pulsar(frmG.cmdSubmit)))
+                 frmN.cmdDetalleG.PerformClick()
+                 Assert.Equal({"Negocios|Debe escribir un número entero en la cantidad del gasto 'Renta 2025'."}, lstMensajes)
+                 frmN.cmdAdd.PerformClick()
+                 Responder(Dialogo(Of frmGastosNegocio)(Sub(frmG) Pulsar(frmG.cmdSubmit)))
+                 frmN.cmdDetalleG.PerformClick()
+                 Assert.Equal(0, Pendientes)
+             End Sub)
+    End Sub
+
 End Class

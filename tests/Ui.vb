@@ -167,6 +167,14 @@ Module Ui
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lv, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Types the text in the row's amount cell as a user does: through the cell's editing control, then leaves it.</summary>
+    Public Sub Escribir(ByVal dg As DataGridView, ByVal intFila As Integer, ByVal strTexto As String)
+        dg.CurrentCell = dg(1, intFila)
+        dg.BeginEdit(True)
+        dg.EditingControl.Text = strTexto
+        dg.EndEdit()
+    End Sub
+
     Public ReadOnly Property Pendientes() As Integer
         Get
             Return colRespuestas.Count
